@@ -1,0 +1,64 @@
+Imports System.Data.OleDb
+
+Public Class DBOperation2
+    Public Shared Function DBOperate(ByVal SQLString As String) As DataTable
+        Dim myTable As New DataTable
+
+        Try
+            ' The database file is resolved relative to the executable's folder.
+            Dim ConnectionString As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath() + "\database\apache.mdb"
+
+            Dim AccessConnection As New OleDbConnection(ConnectionString)
+
+            Dim AccessCommand As New OleDbCommand(SQLString, AccessConnection)
+
+            AccessCommand.CommandType = CommandType.Text
+
+
+            '得到SQL语句的类型，区分数据操作和数据查询
+            Dim SQLType() As String = SQLString.Split(" ")
+            ' The first space-separated word is matched case-insensitively inside
+            ' "INSERT,DELETE,UPDATE". A leading space gives an empty first word, which InStr also
+            ' finds, so that statement runs as a non-query.
+            If InStr("INSERT,DELETE,UPDATE", SQLType(0).ToUpper) Then
+                If AccessConnection.State <> ConnectionState.Open Then AccessConnection.Open()
+
+                '执行数据操作语句
+                AccessCommand.ExecuteNonQuery()
+
+                If AccessConnection.State Then AccessConnection.Close()
+
+                Return Nothing
+            Else
+                '更改table的属性，这样如果选择年度等和旧表对应填成 @表是的话，表名还是TEMP@表，而不是table1@表，这样就便于所有表的生成了
+                Dim myDataSet As New DataSet
+                Dim AccessDataAdapter As New OleDbDataAdapter
+                ' Fill names its first result "TEMP", which is the table name looked up on return.
+                AccessDataAdapter.TableMappings.Add("Table", "TEMP")
+
+                AccessDataAdapter.SelectCommand = AccessCommand
+
+                '-------------------------------------------------------
+                If AccessConnection.State <> ConnectionState.Open Then AccessConnection.Open()
+
+                '执行数据操作语句
+                AccessCommand.ExecuteNonQuery()
+
+                '关闭Connection
+                If AccessConnection.State Then AccessConnection.Close()
+                '---------------------------------------------------------
+
+                '---------------------|以下为填充数据集|-----------------------------
+                AccessDataAdapter.Fill(myDataSet)
+
+                '只有一个表，用“”引起来是表名，不是数据库，郁闷一下午
+                Return myDataSet.Tables("TEMP")
+            End If
+
+        Catch ex As Exception
+            ' Callers get Nothing both after any failure and after a successful insert, delete or
+            ' update.
+            Return Nothing
+        End Try
+    End Function
+End Class

@@ -1,0 +1,4 @@
+Partial Class 数据录入
+    Inherits System.Windows.Forms.Form
+
+End Class
