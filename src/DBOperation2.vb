@@ -1,16 +1,25 @@
 Imports System.Data.OleDb
 
 Public Class DBOperation2
-    Public Shared Function DBOperate(ByVal SQLString As String) As DataTable
+    ''' <summary>
+    ''' Runs SQLString on database\apache.mdb, or on the file named by Database. Values fill its ?
+    ''' placeholders in order.
+    ''' </summary>
+    Public Shared Function DBOperate(ByVal SQLString As String, Optional ByVal Database As String = "apache.mdb", Optional ByVal Values() As Object = Nothing) As DataTable
         Dim myTable As New DataTable
 
         Try
             ' The database file is resolved relative to the executable's folder.
-            Dim ConnectionString As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath() + "\database\apache.mdb"
+            Dim ConnectionString As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath() + "\database\" + Database
 
             Dim AccessConnection As New OleDbConnection(ConnectionString)
 
             Dim AccessCommand As New OleDbCommand(SQLString, AccessConnection)
+            If Values IsNot Nothing Then
+                For Each Value As Object In Values
+                    AccessCommand.Parameters.AddWithValue("", Value)
+                Next
+            End If
 
             AccessCommand.CommandType = CommandType.Text
 

@@ -5,7 +5,7 @@ Partial Public Class 数据录入
     ''' Name and admission number must be present before infection details can be opened. Setting
     ''' Checked back to False undoes the tick the click has just made.
     ''' </summary>
-    Private Sub CheckBox2_Click(sender As Object, e As EventArgs)
+    Private Sub CheckBox2_Click(sender As Object, e As EventArgs) Handles CheckBox2.Click
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox2.Checked = False
@@ -72,7 +72,7 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
 
     End Sub
 
@@ -80,7 +80,7 @@ Partial Public Class 数据录入
     ''' Same guard as CheckBox2. Unticking clears the 3h and 6h flags and all seven bundle steps, so
     ''' none of them is saved.
     ''' </summary>
-    Private Sub CheckBox10_Click(sender As Object, e As EventArgs)
+    Private Sub CheckBox10_Click(sender As Object, e As EventArgs) Handles CheckBox10.Click
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox10.Checked = False
@@ -104,7 +104,7 @@ Partial Public Class 数据录入
     ''' <summary>
     ''' CheckBox21 to CheckBox23 can only be ticked while CheckBox20 is ticked.
     ''' </summary>
-    Private Sub CheckBox20_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox20_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox20.CheckedChanged
         If CheckBox20.Checked = True Then
             CheckBox21.Enabled = True
             CheckBox22.Enabled = True

@@ -3,14 +3,6 @@ Partial Public Class 数据录入
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Doubles each single quote so that typed text stays inside its quoted SQL literal. For
-    ''' example, A'B becomes A''B.
-    ''' </summary>
-    Private Function SqlText(ByVal value As String) As String
-        Return Replace(value, "'", "''")
-    End Function
-
-    ''' <summary>
     ''' Writes the edited form back to an existing row of 基本信息 using two UPDATE statements. It first
     ''' checks the required fields and that a diagnosis has been entered. After saving it reloads
     ''' the 查询 grid, clicks its sxButton and closes this form.
@@ -293,7 +285,7 @@ Partial Public Class 数据录入
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The click is blocked only when both name and hospital number are empty. Either one alone
         ' lets it through.
         If TextBox1.Text = "" And TextBox2.Text = "" Then
@@ -313,7 +305,7 @@ Partial Public Class 数据录入
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Both name and hospital number must be filled before 患者诊断 opens.
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请先输入姓名、住院号", vbExclamation, "消息框")
@@ -325,11 +317,11 @@ Partial Public Class 数据录入
     ''' <summary>
     ''' Label30 is shown only while TextBox4, the APACHE II score box, has focus.
     ''' </summary>
-    Private Sub TextBox4_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox4_GotFocus(sender As Object, e As EventArgs) Handles TextBox4.GotFocus
         Label30.Visible = True
     End Sub
 
-    Private Sub TextBox4_Leave(sender As Object, e As EventArgs)
+    Private Sub TextBox4_Leave(sender As Object, e As EventArgs) Handles TextBox4.Leave
         Label30.Visible = False
     End Sub
 End Class

@@ -21,7 +21,7 @@ Partial Public Class 数据录入
     '数据区·end
 
     '事件区·begin
-    Private Sub Main_Load(sender As Object, e As EventArgs)
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Text = "ICU信息化系统 — " & Text & "  —  " & Form1.YyTB.Text  '主题
         ' The list must hold at least one item, or index 0 is out of range.
         ComboBox1.SelectedIndex = 0  '性别
@@ -45,7 +45,7 @@ Partial Public Class 数据录入
         DateTimePicker2.Value = Today
     End Sub
 
-    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker2.ValueChanged
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Long
         DateTimePicker2.CustomFormat = "null"
         rqxj()
@@ -77,7 +77,7 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub ComboBox3_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ComboBox3_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox3.KeyDown
         ' The arrow keys pass through. Space opens the picker. Any other key, Enter and Tab
         ' included, shows a warning and blanks the text, so only list choices or picker results
         ' remain.
@@ -90,7 +90,7 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub ComboBox4_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ComboBox4_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox4.KeyDown
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
         ElseIf e.KeyCode = Keys.Space Then
             出科科室.Show()
@@ -100,14 +100,14 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub textbox8_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub textbox8_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox8.KeyDown
         If e.KeyCode = Keys.Space Then
             SOFA评分.Show()
             TextBox8.Text = ""
         End If
     End Sub
 
-    Private Sub textbox4_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub textbox4_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox4.KeyDown
         If e.KeyCode = Keys.Space Then
             ' The APACHE page opens only after name and hospital number are filled in.
             If TextBox1.Text = "" Or TextBox2.Text = "" Then
@@ -119,7 +119,7 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub TextBox4_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
         ' This accepts digits, backspace and one decimal point. A minus sign is accepted only
         ' while the box is empty, so it can only lead the number.
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back) Then
@@ -135,7 +135,7 @@ Partial Public Class 数据录入
         End If
     End Sub
 
-    Private Sub CheckBox1_Click(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_Click(sender As Object, e As EventArgs) Handles CheckBox1.Click
         ' Without name and hospital number the tick is undone, so the medication page cannot open.
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")

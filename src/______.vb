@@ -1,13 +1,22 @@
 Public Class 出科科室
     Dim RowIndex As Integer
 
-    Function LoadClass() As DataTable
+    ''' <summary>
+    ''' The box of 数据录入 that the chosen department goes to; 入科科室 picks for ComboBox3.
+    ''' </summary>
+    Protected Overridable ReadOnly Property Target As ComboBox
+        Get
+            Return 数据录入.ComboBox4
+        End Get
+    End Property
+
+    Protected Overridable Function LoadClass() As DataTable
         '读取科室表到datagridview1中
         DataGridView1.ReadOnly = 1
         Return DBOperate("SELECT 出科科室,拼音简码 FROM 出科科室列表")
     End Function
 
-    Function LoadClass1() As DataTable
+    Protected Overridable Function LoadClass1() As DataTable
         '查询功能
         Dim Keyword As String = TextBox2.Text.Replace("'", "''")
         ' Quotes are doubled so typed text stays inside the literal; an empty box gives '%%' and
@@ -46,10 +55,10 @@ Public Class 出科科室
         If Label5.Text = "无数据" Then
             '如果没有值，则弹出消息框，提示科室不存在
             MsgBox("没有找到你需要的科室，可以在<科室名称维护>中添加", vbExclamation, "消息框")
-            数据录入.ComboBox4.Text = ""
+            Target.Text = ""
         Else
             '如果有值，则分配给comboBox4
-            数据录入.ComboBox4.Text = Label5.Text
+            Target.Text = Label5.Text
         End If
     End Sub
 
@@ -61,7 +70,7 @@ Public Class 出科科室
             MsgBox("没有找到你需要的科室，可以在<科室名称维护>中添加", vbExclamation, "消息框")
         Else
             数据录入.Show()
-            数据录入.ComboBox4.Text = Label5.Text '把标签Label5的值分配给comboBox4
+            Target.Text = Label5.Text '把标签Label5的值分配给comboBox4
             ' Closing also runs Main_Closed, which writes Label5 to ComboBox4 again.
             Me.Close()
         End If
