@@ -57,6 +57,7 @@ Public Class APACHE评分
                 ChsTB.Text = DataGridView2.Rows(i).Cells(5).Value
                 TextBox1.Text = DataGridView2.Rows(i).Cells(6).Value
                 TextBox2.Text = DataGridView2.Rows(i).Cells(7).Value
+                TextBox5.Text = DataGridView2.Rows(i).Cells(7).Value
             End If
         Next
     End Sub
@@ -324,7 +325,7 @@ Public Class APACHE评分
     End Sub
     Private Sub HctTB_TextChanged(sender As Object, e As EventArgs) Handles HCTTB.TextChanged
         HCT = Val(HCTTB.Text)
-        If HCT >= 30 And HCT < 46 Then
+        If HCT >= 30 And HCT < 46 Or HCTTB.Text = "" Then
             HCT = 0
         ElseIf HCT >= 46 And HCT < 50 Then
             HCT = 1

@@ -365,7 +365,7 @@ Partial Public Class 查询
                     If jbxxDGV.Rows(i).Cells(a).Value.ToString = grbw10L.Text And jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
                         grbw10 = grbw10 + 1
                     End If
-                    If jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw1L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw2L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw3L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw4L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw5L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw6L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw7L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw8L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw9L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw10L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> "" And jbxxDGV.Rows(i).Cells(55).Value.ToString = "是" Then
+                    If jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw1L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw2L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw3L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw4L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw5L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw6L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw7L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw8L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw9L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> grbw10L.Text And jbxxDGV.Rows(i).Cells(a).Value.ToString <> "" And jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
                         grbw11 = grbw11 + 1
                     End If
 

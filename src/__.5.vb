@@ -217,9 +217,9 @@ Partial Public Class 查询
                 数据录入.yg6.Checked = True
             End If
 
-            ' Cells 130 and 135 use the caption-match rule. The bundle cells around them count as
-            ' checked only when they hold exactly "是".
-            If jbxxDGV.Rows(RowIndex).Cells(130).Value.ToString() = 数据录入.CheckBox11.Text Then
+            ' Cells 130 and 135, like the bundle cells around them, count as checked only when they
+            ' hold exactly "是", as Yanzheng and gx store them.
+            If jbxxDGV.Rows(RowIndex).Cells(130).Value.ToString() = "是" Then
                 数据录入.CheckBox11.Checked = True
             End If
             If jbxxDGV.Rows(RowIndex).Cells(131).Value.ToString() = "是" Then
@@ -234,7 +234,7 @@ Partial Public Class 查询
             If jbxxDGV.Rows(RowIndex).Cells(134).Value.ToString() = "是" Then
                 数据录入.bundle4.Checked = True
             End If
-            If jbxxDGV.Rows(RowIndex).Cells(135).Value.ToString() = 数据录入.CheckBox12.Text Then
+            If jbxxDGV.Rows(RowIndex).Cells(135).Value.ToString() = "是" Then
                 数据录入.CheckBox12.Checked = True
             End If
             If jbxxDGV.Rows(RowIndex).Cells(136).Value.ToString() = "是" Then

@@ -163,9 +163,9 @@ Partial Public Class 数据录入
             ydJHW = TextBox9.Text
         End If
 
-        ' Unlike the flags above, an unchecked resistance box stores an empty string, not "0". A
-        ' checked box stores the caption of the yg label, so all six slots share the same word. f1
-        ' to f6 go to 感染诊断1耐药 through 感染诊断6耐药.
+        ' Unlike the flags above, an unchecked 院感 box stores an empty string, not "0". A checked
+        ' box stores the caption of the yg label, so all six slots share the same word. f1 to f6 go
+        ' to 感染诊断1院感 through 感染诊断6院感.
         If yg1.Checked = True Then
             f1 = yg.Text
         Else
@@ -197,9 +197,8 @@ Partial Public Class 数据录入
             f6 = ""
         End If
 
-        ' The hospital-acquired boxes follow the same rule. A checked box stores the ny label
-        ' caption and an unchecked one stores an empty string. g1 to g6 go to 感染诊断1院感 through
-        ' 感染诊断6院感.
+        ' The 耐药 boxes follow the same rule. A checked box stores the ny label caption and an
+        ' unchecked one stores an empty string. g1 to g6 go to 感染诊断1耐药 through 感染诊断6耐药.
         If ny1.Checked = True Then
             g1 = ny.Text
         Else
@@ -260,12 +259,12 @@ Partial Public Class 数据录入
                         "药物11名称='" + SqlText(yw11.Text) + "',药物11DDD值='" + SqlText(yw11a.Text) + "',药物11总数量='" + SqlText(yw11b.Text) + "',药物11DDDs='" + SqlText(yw11c.Text) + "',药物12名称='" + SqlText(yw12.Text) + "',药物12DDD值='" + SqlText(yw12a.Text) + "',药物12总数量='" + SqlText(yw12b.Text) + "',药物12DDDs='" + SqlText(yw12c.Text) + "'," + vbCrLf +
                         "病原送检 ='" + Kjwsw + "',是否感染 ='" + zzhm + "',院感 ='" + rgqd + "',耐药 ='" + bg + "',VAP ='" + fjhpg + "',CRBSI ='" + fzjzrICU + "',CAUTI ='" + zcru48H + "',感染性休克 ='" + Q + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
 
-                zzzd = "UPDATE 基本信息 SET 感染诊断1名称='" + SqlText(grzd1.Text) + "',感染诊断1耐药='" + f1 + "',感染诊断1院感='" + g1 + "',感染诊断1微生物1='" + SqlText(wsw1a.Text) + "',感染诊断1微生物2='" + SqlText(wsw1b.Text) + "',感染诊断1微生物3='" + SqlText(wsw1c.Text) + "',感染诊断1微生物4='" + SqlText(wsw1d.Text) + "',感染诊断1微生物5='" + SqlText(wsw1e.Text) + "'," + vbCrLf +
-                "感染诊断2名称='" + SqlText(grzd2.Text) + "',感染诊断2耐药='" + f2 + "',感染诊断2院感='" + g2 + "',感染诊断2微生物1='" + SqlText(wsw2a.Text) + "',感染诊断2微生物2='" + SqlText(wsw2b.Text) + "',感染诊断2微生物3='" + SqlText(wsw2c.Text) + "',感染诊断2微生物4='" + SqlText(wsw2d.Text) + "',感染诊断2微生物5='" + SqlText(wsw2e.Text) + "'," + vbCrLf +
-                "感染诊断3名称='" + SqlText(grzd3.Text) + "',感染诊断3耐药='" + f3 + "',感染诊断3院感='" + g3 + "',感染诊断3微生物1='" + SqlText(wsw3a.Text) + "',感染诊断3微生物2='" + SqlText(wsw3b.Text) + "',感染诊断3微生物3='" + SqlText(wsw3c.Text) + "',感染诊断3微生物4='" + SqlText(wsw3d.Text) + "',感染诊断3微生物5='" + SqlText(wsw3e.Text) + "'," + vbCrLf +
-                "感染诊断4名称='" + SqlText(grzd4.Text) + "',感染诊断4耐药='" + f4 + "',感染诊断4院感='" + g4 + "',感染诊断4微生物1='" + SqlText(wsw4a.Text) + "',感染诊断4微生物2='" + SqlText(wsw4b.Text) + "',感染诊断4微生物3='" + SqlText(wsw4c.Text) + "',感染诊断4微生物4='" + SqlText(wsw4d.Text) + "',感染诊断4微生物5='" + SqlText(wsw4e.Text) + "'," + vbCrLf +
-                "感染诊断5名称='" + SqlText(grzd5.Text) + "',感染诊断5耐药='" + f5 + "',感染诊断5院感='" + g5 + "',感染诊断5微生物1='" + SqlText(wsw5a.Text) + "',感染诊断5微生物2='" + SqlText(wsw5b.Text) + "',感染诊断5微生物3='" + SqlText(wsw5c.Text) + "',感染诊断5微生物4='" + SqlText(wsw5d.Text) + "',感染诊断5微生物5='" + SqlText(wsw5e.Text) + "'," + vbCrLf +
-                "感染诊断6名称='" + SqlText(grzd6.Text) + "',感染诊断6耐药='" + f6 + "',感染诊断6院感='" + g6 + "',感染诊断6微生物1='" + SqlText(wsw6a.Text) + "',感染诊断6微生物2='" + SqlText(wsw6b.Text) + "',感染诊断6微生物3='" + SqlText(wsw6c.Text) + "',感染诊断6微生物4='" + SqlText(wsw6d.Text) + "',感染诊断6微生物5='" + SqlText(wsw6e.Text) + "'," + vbCrLf +
+                zzzd = "UPDATE 基本信息 SET 感染诊断1名称='" + SqlText(grzd1.Text) + "',感染诊断1耐药='" + g1 + "',感染诊断1院感='" + f1 + "',感染诊断1微生物1='" + SqlText(wsw1a.Text) + "',感染诊断1微生物2='" + SqlText(wsw1b.Text) + "',感染诊断1微生物3='" + SqlText(wsw1c.Text) + "',感染诊断1微生物4='" + SqlText(wsw1d.Text) + "',感染诊断1微生物5='" + SqlText(wsw1e.Text) + "'," + vbCrLf +
+                "感染诊断2名称='" + SqlText(grzd2.Text) + "',感染诊断2耐药='" + g2 + "',感染诊断2院感='" + f2 + "',感染诊断2微生物1='" + SqlText(wsw2a.Text) + "',感染诊断2微生物2='" + SqlText(wsw2b.Text) + "',感染诊断2微生物3='" + SqlText(wsw2c.Text) + "',感染诊断2微生物4='" + SqlText(wsw2d.Text) + "',感染诊断2微生物5='" + SqlText(wsw2e.Text) + "'," + vbCrLf +
+                "感染诊断3名称='" + SqlText(grzd3.Text) + "',感染诊断3耐药='" + g3 + "',感染诊断3院感='" + f3 + "',感染诊断3微生物1='" + SqlText(wsw3a.Text) + "',感染诊断3微生物2='" + SqlText(wsw3b.Text) + "',感染诊断3微生物3='" + SqlText(wsw3c.Text) + "',感染诊断3微生物4='" + SqlText(wsw3d.Text) + "',感染诊断3微生物5='" + SqlText(wsw3e.Text) + "'," + vbCrLf +
+                "感染诊断4名称='" + SqlText(grzd4.Text) + "',感染诊断4耐药='" + g4 + "',感染诊断4院感='" + f4 + "',感染诊断4微生物1='" + SqlText(wsw4a.Text) + "',感染诊断4微生物2='" + SqlText(wsw4b.Text) + "',感染诊断4微生物3='" + SqlText(wsw4c.Text) + "',感染诊断4微生物4='" + SqlText(wsw4d.Text) + "',感染诊断4微生物5='" + SqlText(wsw4e.Text) + "'," + vbCrLf +
+                "感染诊断5名称='" + SqlText(grzd5.Text) + "',感染诊断5耐药='" + g5 + "',感染诊断5院感='" + f5 + "',感染诊断5微生物1='" + SqlText(wsw5a.Text) + "',感染诊断5微生物2='" + SqlText(wsw5b.Text) + "',感染诊断5微生物3='" + SqlText(wsw5c.Text) + "',感染诊断5微生物4='" + SqlText(wsw5d.Text) + "',感染诊断5微生物5='" + SqlText(wsw5e.Text) + "'," + vbCrLf +
+                "感染诊断6名称='" + SqlText(grzd6.Text) + "',感染诊断6耐药='" + g6 + "',感染诊断6院感='" + f6 + "',感染诊断6微生物1='" + SqlText(wsw6a.Text) + "',感染诊断6微生物2='" + SqlText(wsw6b.Text) + "',感染诊断6微生物3='" + SqlText(wsw6c.Text) + "',感染诊断6微生物4='" + SqlText(wsw6d.Text) + "',感染诊断6微生物5='" + SqlText(wsw6e.Text) + "'," + vbCrLf +
                 "3hBundle='" + W + "',测定乳酸浓度 ='" + Bundle3H1 + "',应用抗菌药物前留取血培养 ='" + Bundle3H2 + "',给予广谱抗菌药物 ='" + Bundle3H3 + "',给予晶体液进行复苏 ='" + Bundle3H4 + "',6hBundle='" + E + "',重复测量乳酸水平 ='" + Bundle6H1 + "',给予升压药物进行复苏 ='" + Bundle6H2 + "',测量CVP和ScvO2='" + Bundle6H3 + "'," + vbCrLf +
                 "诊断1='" + SqlText(zd1.Text) + "',诊断2='" + SqlText(zd2.Text) + "',诊断3='" + SqlText(zd3.Text) + "',诊断4='" + SqlText(zd4.Text) + "',诊断5='" + SqlText(zd5.Text) + "',诊断6='" + SqlText(zd6.Text) + "'," + vbCrLf +
                 "诊断7='" + SqlText(zd7.Text) + "',诊断8='" + SqlText(zd8.Text) + "',诊断9='" + SqlText(zd9.Text) + "',诊断10='" + SqlText(zd10.Text) + "',诊断11='" + SqlText(zd11.Text) + "',诊断12='" + SqlText(zd12.Text) + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
