@@ -32,7 +32,7 @@ Public Class 出科科室列表
             MsgBox("请输入出科科室名称", vbExclamation, "消息框")
             Exit Sub
         End If
-        DBOperate("INSERT INTO 出科科室列表(出科科室,拼音简码) VALUES(?,?)", TextBox1.Text, TextBox2.Text.ToUpper())
+        DBOperate("INSERT INTO 出科科室列表(出科科室,拼音简码) VALUES(?,?)", TextBox1.Text, TextBox2.Text)
         TextBox1.Text = ""
         TextBox2.Text = ""
         出科科室列表_Load(sender, e)

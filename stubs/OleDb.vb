@@ -86,26 +86,34 @@ Namespace Global.System.Data.OleDb
     End Class
 
     ''' <summary>
-    ''' Jet's Year(date); the number comes back as text, so it compares equal to a quoted '2026'.
+    ''' Jet's Year(date) and Month(date). The number comes back as text, so it compares equal to a
+    ''' quoted '2026'.
     ''' </summary>
-    <SqliteFunction(Name:="year", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class JetYear
+    Friend MustInherit Class JetDatePart
         Inherits SqliteFunction
 
+        Protected MustOverride Function Part(ByVal value As Date) As Integer
+
         Public Overrides Function Invoke(ByVal args() As Object) As Object
-            Return If(IsDBNull(args(0)), args(0), CStr(CDate(args(0)).Year))
+            Return If(IsDBNull(args(0)), args(0), CStr(Part(CDate(args(0)))))
         End Function
     End Class
 
-    ''' <summary>
-    ''' Jet's Month(date), as text like Year.
-    ''' </summary>
+    <SqliteFunction(Name:="year", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend Class JetYear
+        Inherits JetDatePart
+
+        Protected Overrides Function Part(ByVal value As Date) As Integer
+            Return value.Year
+        End Function
+    End Class
+
     <SqliteFunction(Name:="month", Arguments:=1, FuncType:=FunctionType.Scalar)>
     Friend Class JetMonth
-        Inherits SqliteFunction
+        Inherits JetDatePart
 
-        Public Overrides Function Invoke(ByVal args() As Object) As Object
-            Return If(IsDBNull(args(0)), args(0), CStr(CDate(args(0)).Month))
+        Protected Overrides Function Part(ByVal value As Date) As Integer
+            Return value.Month
         End Function
     End Class
 
