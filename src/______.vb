@@ -57,7 +57,7 @@ Public Class 出科科室
             MsgBox("没有找到你需要的科室，可以在<科室名称维护>中添加", vbExclamation, "消息框")
             Target.Text = ""
         Else
-            '如果有值，则分配给comboBox4
+            '如果有值，则分配给Target
             Target.Text = Label5.Text
         End If
     End Sub
@@ -70,8 +70,8 @@ Public Class 出科科室
             MsgBox("没有找到你需要的科室，可以在<科室名称维护>中添加", vbExclamation, "消息框")
         Else
             数据录入.Show()
-            Target.Text = Label5.Text '把标签Label5的值分配给comboBox4
-            ' Closing also runs Main_Closed, which writes Label5 to ComboBox4 again.
+            Target.Text = Label5.Text '把标签Label5的值分配给Target
+            ' Closing also runs Main_Closed, which writes Label5 to Target again.
             Me.Close()
         End If
     End Sub
