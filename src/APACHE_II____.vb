@@ -207,16 +207,16 @@ Public Class APACHE_II评分查询
     End Sub
     ''' <summary>
     ''' The DELETE matches on 住院号 alone, so every record with that admission number is removed, not
-    ''' only the selected row. The message and the True result do not depend on the outcome.
+    ''' only the selected row. The message and the result tell whether the DELETE went through.
     ''' </summary>
     Function Del_Record(ByVal str As String) As Boolean
         ' Deleting the selected record from the database
 
-        DBOperation2.DBOperate("DELETE FROM APACHE评分 WHERE 住院号='" & Replace(str, "'", "''") & "'")
+        Dim deleted As Boolean = DBOperation2.DBOperate("DELETE FROM APACHE评分 WHERE 住院号='" & Replace(str, "'", "''") & "'") IsNot Nothing
 
-        MsgBox("成功删除", vbExclamation, "消息框")
+        MsgBox(If(deleted, "成功删除", "删除失败"), vbExclamation, "消息框")
 
-        Return True
+        Return deleted
     End Function
     Private Sub ScButton_Click(sender As Object, e As EventArgs) Handles ScButton.Click
         ' RowIndex starts at 0, so the first row is used if nothing was clicked. A header click
@@ -244,6 +244,14 @@ Public Class APACHE_II评分查询
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A rebound grid holds other rows, so the remembered row goes back to the first one, as after
+    ''' a delete.
+    ''' </summary>
+    Private Sub DataGridView1_DataSourceChanged(sender As Object, e As EventArgs) Handles DataGridView1.DataSourceChanged
+        RowIndex = 0
     End Sub
 
     ''' <summary>
@@ -331,25 +339,27 @@ Public Class APACHE_II评分查询
         If Rs = MsgBoxResult.Yes Then
             ' Appends every row from the file at C:\ to the live table. The table is then rebuilt
             ' from a DISTINCT copy, so only rows identical in every column collapse. Two records
-            ' with the same admission number but any differing field both stay.
-            DBOperation2.DBOperate("insert into .\database\apache.mdb.apache评分 Select * From C:\apache.mdb.apache评分")
+            ' with the same admission number but any differing field both stay. The live tables
+            ' need no qualifier, as the connection is apache.mdb's; the other file is named in brackets.
+            Dim imported As Boolean = DBOperation2.DBOperate("insert into apache评分 Select * From [C:\apache.mdb].apache评分") IsNot Nothing
 
             ' Order matters here: 临时表 must be filled before the DELETE below empties the live
             ' table. The five statements run as separate calls, so a failure after the DELETE
             ' leaves the rows only in 临时表.
-            DBOperation2.DBOperate("Select distinct * into .\database\apache.mdb.临时表 from .\database\apache.mdb.apache评分")
+            DBOperation2.DBOperate("Select distinct * into 临时表 from apache评分")
 
-            DBOperation2.DBOperate("delete from .\database\apache.mdb.apache评分")
+            DBOperation2.DBOperate("delete from apache评分")
 
-            DBOperation2.DBOperate("insert into .\database\apache.mdb.apache评分 Select * From .\database\apache.mdb.临时表")
+            DBOperation2.DBOperate("insert into apache评分 Select * From 临时表")
 
-            DBOperation2.DBOperate("DROP TABLE .\database\apache.mdb.临时表")
+            DBOperation2.DBOperate("DROP TABLE 临时表")
 
             ' Only the grid is reloaded. The band figures keep their old values until 统计 runs
             ' again.
             DataGridView1.DataSource = LoadClass()
 
-            MsgBox("成功导入数据库,已自动删除完全重复的数据记录！", vbInformation, "提示")
+            ' Success is told only when the rows from C:\ were appended.
+            MsgBox(If(imported, "成功导入数据库,已自动删除完全重复的数据记录！", "导入失败"), vbInformation, "提示")
         End If
 
     End Sub
@@ -648,7 +658,11 @@ Public Class APACHE_II评分查询
             worksheet.SetCellData(New unvell.ReoGrid.CellPosition("F6"), DataGridView1.Rows.Item(RowIndex).Cells(2).Value)
             worksheet.SetCellData(New unvell.ReoGrid.CellPosition("G6"), DataGridView1.Rows.Item(RowIndex).Cells(5).Value)
 
-            ' Columns 29–35 hold "是" for yes, and a label is written only in that case.
+            ' Columns 29–35 hold "是" for yes, and a label is written only in that case. The sheet
+            ' is shared by every print, so the labels of the patient printed last are cleared first.
+            For Each label As String In {"F10", "F11", "F12", "F13", "F14", "F16", "F17"}
+                worksheet.SetCellData(New unvell.ReoGrid.CellPosition(label), "")
+            Next
             If DataGridView1.Rows.Item(RowIndex).Cells(29).Value = "是" Then
                 worksheet.SetCellData(New unvell.ReoGrid.CellPosition("F10"), "严重心血管系统疾病")
             End If
@@ -824,9 +838,9 @@ Public Class APACHE_II评分查询
         ' On Error Resume Next covers the whole method, so any later error is skipped and the next
         ' statement runs.
         On Error Resume Next
-        ' This only probes whether Excel can be created. The instance actually used is the one
-        ' created below.
-        CreateObject("Excel.Application")
+        ' This only probes whether Excel can be created, and quits the probe. The instance actually
+        ' used is the one created below.
+        CreateObject("Excel.Application").Quit()
         If Err.Number <> 0 Then
             Err.Clear()
             MsgBox("本机没有安装Excel，如想使用Excel相关功能，需安装有Microsoft Excel才行！", vbInformation, "提示")

@@ -439,9 +439,8 @@ Public Class APACHE评分
         End If
     End Sub
     Private Sub BcButton_Click(sender As Object, e As EventArgs) Handles BcButton.Click
-        ' Saving is blocked only when name and hospital number are both empty. It also needs the R
-        ' value in TextBox2.
-        If XmTB.Text = "" And ZyhTB.Text = "" Then
+        ' Saving needs both name and hospital number, and the R value in TextBox2.
+        If XmTB.Text = "" Or ZyhTB.Text = "" Then
             MsgBox("请输入姓名、住院号!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "消息框")
             Exit Sub
         ElseIf TextBox2.Text = "" Then
@@ -514,9 +513,10 @@ Public Class APACHE评分
 '" & SqlText(WbcTB.Text) & "','" & SqlText(HCTTB.Text) & "','" & SqlText(GCSE) & "','" & SqlText(GCSV) & "','" & SqlText(GCSM) & "',
 '" & mxb1 & "','" & mxb2 & "','" & mxb3 & "','" & mxb4 & "','" & mxb5 & "','" & ss1 & "','" & ss2 & "','" & SqlText(TextBox3.Text) & "','" & SqlText(TextBox4.Text) & "')"
         End If
-        MsgBox("保存成功", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "消息框")
-        DBOperation2.DBOperate(sql)
-        Return True
+        ' Only an assessment that the insert stored is reported saved and returns True.
+        Dim saved As Boolean = DBOperation2.DBOperate(sql) IsNot Nothing
+        MsgBox(If(saved, "保存成功", "保存失败"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "消息框")
+        Return saved
 
     End Function
     Private Sub GX()
@@ -564,8 +564,7 @@ PH ='" & SqlText(PhTB.Text) & "',HCO3 ='" & SqlText(Hco3TB.Text) & "',PAO2 ='" &
 WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反应 ='" & SqlText(GCSE) & "',语言反应 ='" & SqlText(GCSV) & "',肢体动作 ='" & SqlText(GCSM) & "',
 严重心血管系统疾病 ='" & mxb1 & "',严重呼吸系统疾病 ='" & mxb2 & "',严重肝脏疾病 ='" & mxb3 & "',严重肾脏疾病 ='" & mxb4 & "',严重免疫功能障碍 ='" & mxb5 & "',
 择期手术后 ='" & ss1 & "',未行手术或择期手术后 ='" & ss2 & "',是否手术患者='" & SqlText(TextBox3.Text) & "',选择的疾病 ='" & SqlText(TextBox4.Text) & "' WHERE 住院号='" & SqlText(ZyhTB.Text) & "'"
-        MsgBox("更新成功", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "消息框")
-        DBOperation2.DBOperate(sql)
+        MsgBox(If(DBOperation2.DBOperate(sql) IsNot Nothing, "更新成功", "更新失败"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "消息框")
         ' Clearing each box raises its TextChanged handler, which rescores that item.
         XmTB.Text = ""
         ZyhTB.Text = ""
@@ -737,6 +736,11 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
 
         worksheet.SetCellData(New CellPosition("F6"), NlTB.Text)
         worksheet.SetCellData(New CellPosition("G6"), NlfTB.Text)
+        ' The sheet is shared by every print, so the labels of the patient printed last are cleared
+        ' before the ticked ones are written.
+        For Each label As String In {"F10", "F11", "F12", "F13", "F14", "F16", "F17"}
+            worksheet.SetCellData(New CellPosition(label), "")
+        Next
         If Mxb1CB.Checked = True Then
             worksheet.SetCellData(New CellPosition("F10"), Mxb1CB.Text)
         End If

@@ -126,13 +126,14 @@ Partial Public Class 查询
         Dim i As Integer = 0
         Do While i <= jbxxDGV.Rows.Count - 1
             ' Cells are read by position (4, 12, 13, 25, 9), so these averages depend on the
-            ' column order of 基本信息 returned by "Select *".
-            sum = sum + Convert.ToDecimal(jbxxDGV.Rows(i).Cells(4).Value)
-            sum2 = sum2 + Convert.ToDecimal(jbxxDGV.Rows(i).Cells(12).Value)
-            sum3 = sum3 + Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
-            sum4 = sum4 + Convert.ToDecimal(jbxxDGV.Rows(i).Cells(25).Value)
+            ' column order of 基本信息 returned by "Select *". An empty field, a database null
+            ' included, counts as 0.
+            sum = sum + Val(jbxxDGV.Rows(i).Cells(4).Value.ToString)
+            sum2 = sum2 + Val(jbxxDGV.Rows(i).Cells(12).Value.ToString)
+            sum3 = sum3 + Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
+            sum4 = sum4 + Val(jbxxDGV.Rows(i).Cells(25).Value.ToString)
 
-            sum5 = sum5 + Convert.ToDecimal(jbxxDGV.Rows(i).Cells(9).Value)
+            sum5 = sum5 + Val(jbxxDGV.Rows(i).Cells(9).Value.ToString)
             i = i + 1
         Loop
         ' A zero total writes "0" directly, because "#.##" would format zero as an empty string.

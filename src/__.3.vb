@@ -137,43 +137,40 @@ Partial Public Class 查询
 
                 pss = pss + 1
             End If
-            ' When a String is compared with a number, VB converts the string to Double. Cells 9,
-            ' 12 and 4 must therefore hold numeric text, and an empty or non-numeric value throws
-            ' InvalidCastException. A value like "12.5" compares numerically, not as text.
-            If jbxxDGV.Rows(i).Cells(9).Value.ToString >= 30 Then
+            ' Val reads cells 9, 12 and 13 as numbers, so an empty field, a database null included,
+            ' counts as 0. A value like "12.5" compares numerically, not as text.
+            If Val(jbxxDGV.Rows(i).Cells(9).Value.ToString) >= 30 Then
                 rqf48rqrc = rqf48rqrc + 1
             End If
             ' The 15-and-over band overlaps the three upper bands. A score of 17 counts here and
             ' in the 15–20 band, so pf15atotal equals the sum of the 15–20, 20–25 and 25-and-over
             ' counts. The other five bands are half-open: below 10, [10,15), [15,20), [20,25) and
             ' 25 and over. Each numeric score falls in exactly one of them.
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString >= 15 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) >= 15 Then
                 pf15atotal = pf15atotal + 1
-                ' Cell 13 is converted to Decimal and added to a Double total. Convert.ToDecimal
-                ' turns Nothing into 0 and throws on DBNull or non-numeric text. The row is
-                ' counted in the band either way, so a Nothing value adds 0 and lowers that band's
-                ' mean.
-                pf15ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                ' Cell 13 is added to a Double total. The row is counted in the band either way,
+                ' so an empty value adds 0 and lowers that band's mean.
+                pf15ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString < 10 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) < 10 Then
                 pf010total = pf010total + 1
-                pf010ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                pf010ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString >= 10 And jbxxDGV.Rows(i).Cells(12).Value.ToString < 15 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) >= 10 And Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) < 15 Then
                 pf1015total = pf1015total + 1
-                pf1015ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                pf1015ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString >= 15 And jbxxDGV.Rows(i).Cells(12).Value.ToString < 20 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) >= 15 And Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) < 20 Then
                 pf1520atotal = pf1520atotal + 1
-                pf1520ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                pf1520ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString >= 20 And jbxxDGV.Rows(i).Cells(12).Value.ToString < 25 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) >= 20 And Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) < 25 Then
                 pf2025atotal = pf2025atotal + 1
-                pf2025ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                pf2025ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
-            If jbxxDGV.Rows(i).Cells(12).Value.ToString >= 25 Then
+            If Val(jbxxDGV.Rows(i).Cells(12).Value.ToString) >= 25 Then
                 pf25atotal = pf25atotal + 1
-                pf25ctotal += Convert.ToDecimal(jbxxDGV.Rows(i).Cells(13).Value)
+                pf25ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
             ' With CheckBox4 checked, the infection, resistance, site and pathogen counts only
             ' take rows whose cell 81 is "是". Unchecked, every row counts. grtotal below always

@@ -94,7 +94,8 @@ Partial Public Class 查询
         Return (DBOperate(sql))
     End Function
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, CheckBox1.CheckedChanged
-        If CheckBox1.Checked Then
+        ' Where1 keeps whichever of the two filters is still checked.
+        If CheckBox1.Checked Or CheckBox3.Checked Then
             jbxxDGV.DataSource = Where1()
         Else
             jbxxDGV.DataSource = jbxx()
@@ -108,7 +109,7 @@ Partial Public Class 查询
         ' Checks the range first so the query below never runs with the end date before the start
         ' date.
         rqxj()
-        If CheckBox3.Checked Then
+        If CheckBox1.Checked Or CheckBox3.Checked Then
             jbxxDGV.DataSource = Where1()
         Else
             jbxxDGV.DataSource = jbxx()
@@ -187,6 +188,14 @@ Partial Public Class 查询
                 RowIndex = e.RowIndex
             End If
         Next i
+    End Sub
+
+    ''' <summary>
+    ''' A rebound grid holds other rows, so the remembered row goes back to the first one, as after
+    ''' a delete.
+    ''' </summary>
+    Private Sub jbxxDGV_DataSourceChanged(sender As Object, e As EventArgs) Handles jbxxDGV.DataSourceChanged
+        RowIndex = 0
     End Sub
 
     Private Sub jbxxDGV_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles jbxxDGV.RowPrePaint

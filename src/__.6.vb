@@ -108,15 +108,17 @@ Partial Public Class 查询
         If MsgBox("导入后会以添加的形式加入现有的数据中？" & vbCrLf & "需导入的数据库最后修改时间:" & newdb.LastWriteTime & vbCrLf & "确定要导入到新的数据库中吗？", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "确认") = MsgBoxResult.Yes Then
             ' Order matters: merge the imported rows first, then copy DISTINCT rows to a temp
             ' table, empty the table and refill it. Only rows equal in every column collapse, so
-            ' duplicates already in the local table are removed too.
-            DBOperate("insert into .\database\icu.mdb.基本信息 Select * From C:\icu.mdb.基本信息")
-            DBOperate("Select distinct * into .\database\icu.mdb.临时表 from .\database\icu.mdb.基本信息")
-            DBOperate("delete from .\database\icu.mdb.基本信息")
-            DBOperate("insert into .\database\icu.mdb.基本信息 Select * From .\database\icu.mdb.临时表")
+            ' duplicates already in the local table are removed too. The local tables need no
+            ' qualifier, as the connection is icu.mdb's; the other file is named in brackets.
+            Dim imported As Boolean = DBOperate("insert into 基本信息 Select * From [C:\icu.mdb].基本信息") IsNot Nothing
+            DBOperate("Select distinct * into 临时表 from 基本信息")
+            DBOperate("delete from 基本信息")
+            DBOperate("insert into 基本信息 Select * From 临时表")
             ' Drop the temp table so the next import's SELECT INTO can create it again.
-            DBOperate("DROP TABLE .\database\icu.mdb.临时表")
+            DBOperate("DROP TABLE 临时表")
             jbxxDGV.DataSource = jbxx()
-            MsgBox("成功导入数据库,已自动删除完全重复的数据记录！", MsgBoxStyle.Information, "提示")
+            ' Success is told only when the rows from C:\ were appended.
+            MsgBox(If(imported, "成功导入数据库,已自动删除完全重复的数据记录！", "导入失败"), MsgBoxStyle.Information, "提示")
         End If
     End Sub
 End Class

@@ -3,10 +3,10 @@ Partial Public Class 数据录入
 
     ''' <summary>
     ''' Name and admission number must be present before infection details can be opened. Setting
-    ''' Checked back to False undoes the tick the click has just made.
+    ''' Checked back to False undoes the tick the click has just made; an untick always clears.
     ''' </summary>
     Private Sub CheckBox2_Click(sender As Object, e As EventArgs) Handles CheckBox2.Click
-        If TextBox1.Text = "" Or TextBox2.Text = "" Then
+        If (TextBox1.Text = "" Or TextBox2.Text = "") And CheckBox2.Checked Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox2.Checked = False
             Exit Sub
@@ -81,7 +81,7 @@ Partial Public Class 数据录入
     ''' none of them is saved.
     ''' </summary>
     Private Sub CheckBox10_Click(sender As Object, e As EventArgs) Handles CheckBox10.Click
-        If TextBox1.Text = "" Or TextBox2.Text = "" Then
+        If (TextBox1.Text = "" Or TextBox2.Text = "") And CheckBox10.Checked Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox10.Checked = False
             Exit Sub
@@ -420,11 +420,9 @@ Partial Public Class 数据录入
                    "'" & B3H & "','" & BD1 & "','" & BD2 & "','" & BD3 & "','" & BD4 & "','" & B6H & "','" & BD5 & "','" & BD6 & "','" & BD7 & "'," & Chr(13) & Chr(10) &
                    "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & Chr(13) & Chr(10) &
                    "'" & SqlText(zd9.Text) & "','" & SqlText(zd10.Text) & "','" & SqlText(zd11.Text) & "','" & SqlText(zd12.Text) & "')"
-            MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
-
-            DBOperate(sql)
-            ' Only this branch returns True.
-            Yanzheng = True
+            ' Only a record that the insert stored is reported saved and returns True.
+            Yanzheng = DBOperate(sql) IsNot Nothing
+            MsgBox(If(Yanzheng, "保存成功", "保存失败"), MsgBoxStyle.Exclamation, "消息框")
         End If
 
     End Function

@@ -269,12 +269,10 @@ Partial Public Class 数据录入
                 "诊断1='" + SqlText(zd1.Text) + "',诊断2='" + SqlText(zd2.Text) + "',诊断3='" + SqlText(zd3.Text) + "',诊断4='" + SqlText(zd4.Text) + "',诊断5='" + SqlText(zd5.Text) + "',诊断6='" + SqlText(zd6.Text) + "'," + vbCrLf +
                 "诊断7='" + SqlText(zd7.Text) + "',诊断8='" + SqlText(zd8.Text) + "',诊断9='" + SqlText(zd9.Text) + "',诊断10='" + SqlText(zd10.Text) + "',诊断11='" + SqlText(zd11.Text) + "',诊断12='" + SqlText(zd12.Text) + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
 
-                MsgBox("更新成功", vbExclamation, "消息框")
-                ' Both statements find the row by the hospital number in TextBox10, and the first
-                ' one also sets 住院号 from TextBox2. The second statement therefore finds the row
-                ' only if the stored number still equals TextBox10.
-                DBOperate(dbstr)
-                DBOperate(zzzd)
+                ' Both statements find the row by the hospital number in TextBox10, and dbstr also
+                ' sets 住院号 from TextBox2, so zzzd runs first, while the row still holds that number.
+                Dim updated As Boolean = DBOperate(zzzd) IsNot Nothing And DBOperate(dbstr) IsNot Nothing
+                MsgBox(If(updated, "更新成功", "更新失败"), vbExclamation, "消息框")
                 查询.jbxxDGV.DataSource = 查询.jbxx()
                 查询.sxButton.PerformClick()
                 ' The form closes only after the search screen has reloaded its grid.
@@ -285,9 +283,8 @@ Partial Public Class 数据录入
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The click is blocked only when both name and hospital number are empty. Either one alone
-        ' lets it through.
-        If TextBox1.Text = "" And TextBox2.Text = "" Then
+        ' The click is blocked unless both name and hospital number are filled.
+        If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请输入姓名和住院号，否则无法保存!", vbExclamation, "消息框")
         Else
 

@@ -136,8 +136,9 @@ Partial Public Class 数据录入
     End Sub
 
     Private Sub CheckBox1_Click(sender As Object, e As EventArgs) Handles CheckBox1.Click
-        ' Without name and hospital number the tick is undone, so the medication page cannot open.
-        If TextBox1.Text = "" Or TextBox2.Text = "" Then
+        ' Without name and hospital number a tick is undone, so the medication page cannot open;
+        ' an untick always clears.
+        If (TextBox1.Text = "" Or TextBox2.Text = "") And CheckBox1.Checked Then
             MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox1.Checked = False
         Else

@@ -10,6 +10,8 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
+        Implements IDisposable
+
         Friend ReadOnly Sqlite As SqliteConnection
 
         Shared Sub New()
@@ -43,6 +45,10 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Sqlite.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Sqlite.Dispose()
         End Sub
     End Class
 

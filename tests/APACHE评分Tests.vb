@@ -66,8 +66,12 @@ Public Class APACHE评分Tests
                 ChooseR(apache, "20", Function(categories) categories.RB13)
                 apache.BcButton.PerformClick()
                 apache.BcButton.PerformClick()
+                apache.ZyhTB.Text = "Z002"
+                DBOperation2.DBOperate("CREATE TRIGGER refuse BEFORE INSERT ON APACHE评分 BEGIN SELECT RAISE(ABORT, 'refused'); END")
+                apache.BcButton.PerformClick()
                 Assert.Equal("保存成功", Messages(0))
                 Assert.StartsWith("你输入的住院号已经存在", Messages(1))
+                Assert.Equal("保存失败", Messages(2))
                 apache.CxButton.PerformClick()
                 Dim list As APACHE_II评分查询 = Forms.APACHE_II评分查询
                 Dim row As DataGridViewRow = list.DataGridView1.Rows.Cast(Of DataGridViewRow).Single()

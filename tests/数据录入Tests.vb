@@ -19,10 +19,14 @@ Public Class 数据录入Tests
                 SaveRecord("李四", "Z001")
                 SaveRecord("王五", "Z002", Sub(form) form.ComboBox3.Text = "")
                 SaveRecord("赵六", "Z003", diagnosis:="")
+                ' The database refuses the record, as it refuses a value it can't take.
+                Query("CREATE TRIGGER refuse BEFORE INSERT ON 基本信息 BEGIN SELECT RAISE(ABORT, 'refused'); END")
+                SaveRecord("孙七", "Z004")
                 Assert.Equal(1, SavedRecords().Count)
                 Assert.StartsWith("你输入的住院号已经存在", Messages(0))
                 Assert.StartsWith("关键数据未输入", Messages(1))
                 Assert.Equal("请先录入诊断，再做保存数据", Messages(2))
+                Assert.Equal({"保存失败"}, Messages.Skip(3))
             End Sub)
     End Sub
 

@@ -56,6 +56,18 @@ Public Class 查询Tests
     End Sub
 
     <Fact>
+    Public Sub StatisticsCountAnEmptyStayOrScoreAsNothing()
+        Run(Sub()
+                SaveRecord("张三", "Z001")
+                UI.Query("INSERT INTO 基本信息(姓名,住院号,年龄,入科日期) VALUES(?,?,?,?)", "李四", "Z002", "40", "2026-12-02")
+                Dim query As 查询 = Forms.查询
+                query.Show()
+                query.CheckBox4.Checked = True
+                Assert.Equal({"50", "8.5", "1.5", "1"}, {query.TextBox1, query.TextBox6, query.TextBox37, query.pf15aTB}.Select(Function(box) box.Text))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintButtonOpensTheScoreListForTheChosenRow()
         Run(Sub()
                 SaveRecord("张三", "Z001")
