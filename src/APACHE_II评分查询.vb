@@ -16,7 +16,7 @@ Public Class APACHE_II评分查询
     ''' </summary>
     Private nl, T, SBP, DBP, MAP, P, R, PH, HCO3, PaO2, DO2, Na, K, Cr, WBC, HCT, APS, GCSE, GCSV, GCSM As String
 
-    Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub APACHE_II评分查询_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DataGridView1.DataSource = LoadClass()
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
         DataGridView1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing

@@ -9,7 +9,7 @@ Public Class APACHE评分
     ''' </summary>
     Dim nl, T, SBP, DBP, MAP, P, R, PH, HCO3, PaO2, DO2, Na, K, Cr, WBC, HCT, GCS1, GCS2, GCS3, APS As Single '宏变量名 Single型 
     Dim ARF, GCSE, GCSV, GCSM, mxb1, mxb2, mxb3, mxb4, mxb5, ss1, ss2 As String
-    Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub APACHE评分_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "ICU信息化系统 — " + Me.Text + "  ~  " + Form1.YyTB.Text
         XmTB.Text = 数据录入.TextBox1.Text
         ZyhTB.Text = 数据录入.TextBox2.Text
@@ -60,10 +60,6 @@ Public Class APACHE评分
                 TextBox5.Text = DataGridView2.Rows(i).Cells(7).Value
             End If
         Next
-    End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles CxButton.Click
-        APACHE_II评分查询.Show()
-
     End Sub
 #Region "赋值；修改；计算"
     Private Sub NlTB_TextChanged(sender As Object, e As EventArgs) Handles NlTB.TextChanged
@@ -422,7 +418,7 @@ Public Class APACHE评分
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         APACHE_II评分查询.Show()
     End Sub
-    Private Sub NlTB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PhTB.KeyPress, TTB.KeyPress, Hco3TB.KeyPress, Hco3TB.KeyPress, HCTTB.KeyPress, WbcTB.KeyPress, Pao2TB.KeyPress, DbpTB.KeyPress, TextBox1.KeyPress, RTB.KeyPress, CrTB.KeyPress, SbpTB.KeyPress, PTB.KeyPress, NaTB.KeyPress, Do2TB.KeyPress, KTB.KeyPress, NlTB.KeyPress
+    Private Sub NlTB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PhTB.KeyPress, TTB.KeyPress, Hco3TB.KeyPress, HCTTB.KeyPress, WbcTB.KeyPress, Pao2TB.KeyPress, DbpTB.KeyPress, TextBox1.KeyPress, RTB.KeyPress, CrTB.KeyPress, SbpTB.KeyPress, PTB.KeyPress, NaTB.KeyPress, Do2TB.KeyPress, KTB.KeyPress, NlTB.KeyPress
 
         ' Allowed keys are digits, backspace, one decimal point, and "-" only as the first
         ' character of an empty box.

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class SOFA评分
 
-    Private Sub FrmAddClass_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub SOFA评分_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Label7.Text = ""
     End Sub
 

@@ -36,12 +36,12 @@ Public Class 出科科室
         Next
 
         If DataGridView1.RowCount = 0 Then
-            ' Main_Closed compares against this exact text; change both together.
+            ' 出科科室_Closed compares against this exact text; change both together.
             Label5.Text = "无数据" '没有值写入标签
         End If
     End Function
 
-    Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 出科科室_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '窗体载入
         DataGridView1.DataSource = LoadClass() '显示数据库内容
         ' Column indexes follow the SELECT order: 0 is 出科科室, which DataGridView1Click reads.
@@ -50,7 +50,7 @@ Public Class 出科科室
         DataGridView1Click() '显示数据库中的第一条
     End Sub
 
-    Private Sub Main_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+    Private Sub 出科科室_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         '当用户点X退出的时候
         If Label5.Text = "无数据" Then
             '如果没有值，则弹出消息框，提示科室不存在
@@ -71,7 +71,7 @@ Public Class 出科科室
         Else
             数据录入.Show()
             Target.Text = Label5.Text '把标签Label5的值分配给Target
-            ' Closing also runs Main_Closed, which writes Label5 to Target again.
+            ' Closing also runs 出科科室_Closed, which writes Label5 to Target again.
             Me.Close()
         End If
     End Sub

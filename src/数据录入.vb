@@ -21,7 +21,7 @@ Partial Public Class 数据录入
     '数据区·end
 
     '事件区·begin
-    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 数据录入_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Text = "ICU信息化系统 — " & Text & "  —  " & Form1.YyTB.Text  '主题
         ' The list must hold at least one item, or index 0 is out of range.
         ComboBox1.SelectedIndex = 0  '性别

@@ -6,7 +6,7 @@ Imports System.Data.OleDb
 Partial Public Class 查询
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 查询_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The title carries the configured hospital name read from Form1.
         Me.Text = "ICU信息化系统 — " & Me.Text & "  ~  " & Form1.YyTB.Text
         ''基本信息
