@@ -26,7 +26,7 @@ Public Class APACHE_II评分查询
         ' The score-sheet template is loaded once into the hidden grid. Every print writes its
         ' patient into this same worksheet.
         Using excelms = New MemoryStream(My.Resources.DYtemplate)
-            grid.Load(excelms, CType(1, unvell.ReoGrid.IO.FileFormat))
+            grid.Load(excelms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
         End Using
 
         ' An empty YyTB on Form1 disables every action and skips the statistics. RLabel is then

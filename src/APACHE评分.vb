@@ -422,7 +422,7 @@ Public Class APACHE评分
 
         ' Allowed keys are digits, backspace, one decimal point, and "-" only as the first
         ' character of an empty box.
-        If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = "." Or e.KeyChar = Chr(8) Then
+        If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Then
             If e.KeyChar = "." And InStr(DirectCast(sender, System.Windows.Forms.TextBox).Text, ".") > 0 Then
                 e.Handled = True
             Else

@@ -12,7 +12,7 @@ Public Class SOFA评分
         ' Completeness is judged from the six read-only score boxes. They stay empty until a grade
         ' in their group is picked, so a grade of 0 still counts as graded.
         If TextBox1.Text = "" Or TextBox2.Text = "" Or TextBox3.Text = "" Or TextBox4.Text = "" Or TextBox5.Text = "" Or TextBox6.Text = "" Then
-            MsgBox("存在未评估的项目", 48, "消息框")
+            MsgBox("存在未评估的项目", MsgBoxStyle.Exclamation, "消息框")
         Else
             数据录入.TextBox8.Text = Label7.Text
             Me.Close()

@@ -12,7 +12,7 @@ Public Class 出科科室
 
     Protected Overridable Function LoadClass() As DataTable
         '读取科室表到datagridview1中
-        DataGridView1.ReadOnly = 1
+        DataGridView1.ReadOnly = True
         Return DBOperate("SELECT 出科科室,拼音简码 FROM 出科科室列表")
     End Function
 
@@ -87,7 +87,7 @@ Public Class 出科科室
 
     Private Sub TextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox2.KeyDown
         '在textbox2里回车也能实现查询功能
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Button2.PerformClick()
             DataGridView1Click()
         End If

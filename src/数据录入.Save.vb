@@ -381,44 +381,44 @@ Partial Public Class 数据录入
             ' Columns and VALUES are matched only by position, 150 in all, so adding, removing or
             ' moving a field means editing both lists at the same place. The CR/LF pieces are only
             ' whitespace inside the SQL text. Both dates are written as yyyy-MM-dd text.
-            sql = "INSERT INTO 基本信息(姓名,住院号,性别,年龄,床号,医疗组,入科日期,出科日期,住院天数,入科科室,出科科室, " & Chr(13) & Chr(10) &
-                "APACHEII评分,R,SOFA,DVT,人工气道,拔管,非计划拔管,48h再插管,非计划转入ICU,48h重返ICU," & Chr(13) & Chr(10) &
-                "抗菌药物,药物数,DDDs,AUD," & Chr(13) & Chr(10) &
-                "药物1名称,药物1DDD值,药物1总数量,药物1DDDs,药物2名称,药物2DDD值,药物2总数量,药物2DDDs," & Chr(13) & Chr(10) &
-                "药物3名称,药物3DDD值,药物3总数量,药物3DDDs,药物4名称,药物4DDD值,药物4总数量,药物4DDDs," & Chr(13) & Chr(10) &
-                "药物5名称,药物5DDD值,药物5总数量,药物5DDDs,药物6名称,药物6DDD值,药物6总数量,药物6DDDs," & Chr(13) & Chr(10) &
-                "药物7名称,药物7DDD值,药物7总数量,药物7DDDs,药物8名称,药物8DDD值,药物8总数量,药物8DDDs," & Chr(13) + Chr(10) &
-                "药物9名称,药物9DDD值,药物9总数量,药物9DDDs,药物10名称,药物10DDD值,药物10总数量,药物10DDDs," & Chr(13) & Chr(10) &
-                "药物11名称,药物11DDD值,药物11总数量,药物11DDDs,药物12名称,药物12DDD值,药物12总数量,药物12DDDs," & Chr(13) & Chr(10) &
-                "病原送检,是否感染,院感,耐药,VAP,CRBSI,CAUTI,感染性休克," & Chr(13) & Chr(10) &
-                "感染诊断1名称,感染诊断1耐药,感染诊断1院感,感染诊断1微生物1,感染诊断1微生物2,感染诊断1微生物3,感染诊断1微生物4,感染诊断1微生物5," & Chr(13) & Chr(10) &
-                "感染诊断2名称,感染诊断2耐药,感染诊断2院感,感染诊断2微生物1,感染诊断2微生物2,感染诊断2微生物3,感染诊断2微生物4,感染诊断2微生物5," & Chr(13) & Chr(10) &
-                "感染诊断3名称,感染诊断3耐药,感染诊断3院感,感染诊断3微生物1,感染诊断3微生物2,感染诊断3微生物3,感染诊断3微生物4,感染诊断3微生物5," & Chr(13) & Chr(10) &
-                "感染诊断4名称,感染诊断4耐药,感染诊断4院感,感染诊断4微生物1,感染诊断4微生物2,感染诊断4微生物3,感染诊断4微生物4,感染诊断4微生物5," & Chr(13) & Chr(10) &
-                "感染诊断5名称,感染诊断5耐药,感染诊断5院感,感染诊断5微生物1,感染诊断5微生物2,感染诊断5微生物3,感染诊断5微生物4,感染诊断5微生物5," & Chr(13) & Chr(10) &
-                "感染诊断6名称,感染诊断6耐药,感染诊断6院感,感染诊断6微生物1,感染诊断6微生物2,感染诊断6微生物3,感染诊断6微生物4,感染诊断6微生物5," & Chr(13) & Chr(10) &
-                "3hBundle,测定乳酸浓度,应用抗菌药物前留取血培养,给予广谱抗菌药物,给予晶体液进行复苏,6hBundle,重复测量乳酸水平,给予升压药物进行复苏,测量CVP和ScvO2," & Chr(13) & Chr(10) &
+            sql = "INSERT INTO 基本信息(姓名,住院号,性别,年龄,床号,医疗组,入科日期,出科日期,住院天数,入科科室,出科科室, " & vbCrLf &
+                "APACHEII评分,R,SOFA,DVT,人工气道,拔管,非计划拔管,48h再插管,非计划转入ICU,48h重返ICU," & vbCrLf &
+                "抗菌药物,药物数,DDDs,AUD," & vbCrLf &
+                "药物1名称,药物1DDD值,药物1总数量,药物1DDDs,药物2名称,药物2DDD值,药物2总数量,药物2DDDs," & vbCrLf &
+                "药物3名称,药物3DDD值,药物3总数量,药物3DDDs,药物4名称,药物4DDD值,药物4总数量,药物4DDDs," & vbCrLf &
+                "药物5名称,药物5DDD值,药物5总数量,药物5DDDs,药物6名称,药物6DDD值,药物6总数量,药物6DDDs," & vbCrLf &
+                "药物7名称,药物7DDD值,药物7总数量,药物7DDDs,药物8名称,药物8DDD值,药物8总数量,药物8DDDs," & vbCrLf &
+                "药物9名称,药物9DDD值,药物9总数量,药物9DDDs,药物10名称,药物10DDD值,药物10总数量,药物10DDDs," & vbCrLf &
+                "药物11名称,药物11DDD值,药物11总数量,药物11DDDs,药物12名称,药物12DDD值,药物12总数量,药物12DDDs," & vbCrLf &
+                "病原送检,是否感染,院感,耐药,VAP,CRBSI,CAUTI,感染性休克," & vbCrLf &
+                "感染诊断1名称,感染诊断1耐药,感染诊断1院感,感染诊断1微生物1,感染诊断1微生物2,感染诊断1微生物3,感染诊断1微生物4,感染诊断1微生物5," & vbCrLf &
+                "感染诊断2名称,感染诊断2耐药,感染诊断2院感,感染诊断2微生物1,感染诊断2微生物2,感染诊断2微生物3,感染诊断2微生物4,感染诊断2微生物5," & vbCrLf &
+                "感染诊断3名称,感染诊断3耐药,感染诊断3院感,感染诊断3微生物1,感染诊断3微生物2,感染诊断3微生物3,感染诊断3微生物4,感染诊断3微生物5," & vbCrLf &
+                "感染诊断4名称,感染诊断4耐药,感染诊断4院感,感染诊断4微生物1,感染诊断4微生物2,感染诊断4微生物3,感染诊断4微生物4,感染诊断4微生物5," & vbCrLf &
+                "感染诊断5名称,感染诊断5耐药,感染诊断5院感,感染诊断5微生物1,感染诊断5微生物2,感染诊断5微生物3,感染诊断5微生物4,感染诊断5微生物5," & vbCrLf &
+                "感染诊断6名称,感染诊断6耐药,感染诊断6院感,感染诊断6微生物1,感染诊断6微生物2,感染诊断6微生物3,感染诊断6微生物4,感染诊断6微生物5," & vbCrLf &
+                "3hBundle,测定乳酸浓度,应用抗菌药物前留取血培养,给予广谱抗菌药物,给予晶体液进行复苏,6hBundle,重复测量乳酸水平,给予升压药物进行复苏,测量CVP和ScvO2," & vbCrLf &
                 "诊断1,诊断2,诊断3,诊断4,诊断5,诊断6,诊断7,诊断8,诊断9,诊断10,诊断11,诊断12) VALUES(" &
-                "'" & SqlText(TextBox1.Text) & "','" & SqlText(str) & "','" & SqlText(ComboBox1.Text) & "','" & SqlText(TextBox3.Text) & "','" & SqlText(ChTB.Text) & "','" & SqlText(ComboBox2.Text) & "'," & Chr(13) & Chr(10) &
-                "'" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "','" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "','" & SqlText(TextBox80.Text) & "','" & SqlText(ComboBox3.Text) & "','" & SqlText(ComboBox4.Text) & "'," & Chr(13) & Chr(10) &
+                "'" & SqlText(TextBox1.Text) & "','" & SqlText(str) & "','" & SqlText(ComboBox1.Text) & "','" & SqlText(TextBox3.Text) & "','" & SqlText(ChTB.Text) & "','" & SqlText(ComboBox2.Text) & "'," & vbCrLf &
+                "'" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "','" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "','" & SqlText(TextBox80.Text) & "','" & SqlText(ComboBox3.Text) & "','" & SqlText(ComboBox4.Text) & "'," & vbCrLf &
                  "'" & SqlText(TextBox4.Text) & "','" & SqlText(TextBox5.Text) & "','" & SqlText(TextBox8.Text) & "','" & SqlText(ComboBox5.Text) & "','" & SqlText(SFHBZ) & "','" & SqlText(SFSDHXN) & "','" & SqlText(JBXKM) & "','" & SqlText(YJSWZLH) &
-                  "','" & SqlText(HXSYDFHQP) & "','" & SqlText(SCGFKSYWYFK) & "'," & Chr(13) & Chr(10) &
-                   "'" & SqlText(FC) & "','" & SqlText(YZFQQ) & "','" & SqlText(YZFQS) & "','" & SqlText(YZFQQ48) & "'," & Chr(13) & Chr(10) &
-                    "'" & SqlText(yw1.Text) & "','" & SqlText(yw1a.Text) & "','" & SqlText(yw1b.Text) & "','" & SqlText(yw1c.Text) & "','" & SqlText(yw2.Text) & "','" & SqlText(yw2a.Text) & "','" & SqlText(yw2b.Text) & "','" & SqlText(yw2c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(yw3.Text) & "','" & SqlText(yw3a.Text) & "','" & SqlText(yw3b.Text) & "','" & SqlText(yw3c.Text) & "','" & SqlText(yw4.Text) & "','" & SqlText(yw4a.Text) & "','" & SqlText(yw4b.Text) & "','" & SqlText(yw4c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(yw5.Text) & "','" & SqlText(yw5a.Text) & "','" & SqlText(yw5b.Text) & "','" & SqlText(yw5c.Text) & "','" & SqlText(yw6.Text) & "','" & SqlText(yw6a.Text) & "','" & SqlText(yw6b.Text) & "','" & SqlText(yw6c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(yw7.Text) & "','" & SqlText(yw7a.Text) & "','" & SqlText(yw7b.Text) & "','" & SqlText(yw7c.Text) & "','" & SqlText(yw8.Text) & "','" & SqlText(yw8a.Text) & "','" & SqlText(yw8b.Text) & "','" & SqlText(yw8c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(yw9.Text) & "','" & SqlText(yw9a.Text) & "','" & SqlText(yw9b.Text) & "','" & SqlText(yw9c.Text) & "','" & SqlText(yw10.Text) & "','" & SqlText(yw10a.Text) & "','" & SqlText(yw10b.Text) & "','" & SqlText(yw10c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(yw11.Text) & "','" & SqlText(yw11a.Text) & "','" & SqlText(yw11b.Text) & "','" & SqlText(yw11c.Text) & "','" & SqlText(yw12.Text) & "','" & SqlText(yw12a.Text) & "','" & SqlText(yw12b.Text) & "','" & SqlText(yw12c.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(XK) & "','" & SqlText(XC) & "','" & SqlText(GF) & "','" & SqlText(NS) & "','" & SqlText(WQ) & "','" & SqlText(CRBSI) & "','" & SqlText(CAUTI) & "','" & GRXK & "'," & Chr(13) & Chr(10) &
-                   "'" & SqlText(grzd1.Text) & "','" & SqlText(NYSW1) & "','" & SqlText(YGSW1) & "','" & SqlText(wsw1a.Text) & "','" & SqlText(wsw1b.Text) & "','" & SqlText(wsw1c.Text) & "','" & SqlText(wsw1d.Text) & "','" & SqlText(wsw1e.Text) & "'," & Chr(13) & Chr(10) &
-                   "'" & SqlText(grzd2.Text) & "','" & SqlText(NYSW2) & "','" & SqlText(YGSW2) & "','" & SqlText(wsw2a.Text) & "','" & SqlText(wsw2b.Text) & "','" & SqlText(wsw2c.Text) & "','" & SqlText(wsw2d.Text) & "','" & SqlText(wsw2e.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(grzd3.Text) & "','" & SqlText(NYSW3) & "','" & SqlText(YGSW3) & "','" & SqlText(wsw3a.Text) & "','" & SqlText(wsw3b.Text) & "','" & SqlText(wsw3c.Text) & "','" & SqlText(wsw3d.Text) & "','" & SqlText(wsw3e.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(grzd4.Text) & "','" & SqlText(NYSW4) & "','" & SqlText(YGSW4) & "','" & SqlText(wsw4a.Text) & "','" & SqlText(wsw4b.Text) & "','" & SqlText(wsw4c.Text) & "','" & SqlText(wsw4d.Text) & "','" & SqlText(wsw4e.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(grzd5.Text) & "','" & SqlText(NYSW5) & "','" & SqlText(YGSW5) & "','" & SqlText(wsw5a.Text) & "','" & SqlText(wsw5b.Text) & "','" & SqlText(wsw5c.Text) & "','" & SqlText(wsw5d.Text) & "','" & SqlText(wsw5e.Text) & "'," & Chr(13) & Chr(10) &
-                  "'" & SqlText(grzd6.Text) & "','" & SqlText(NYSW6) & "','" & SqlText(YGSW6) & "','" & SqlText(wsw6a.Text) & "','" & SqlText(wsw6b.Text) & "','" & SqlText(wsw6c.Text) & "','" & SqlText(wsw6d.Text) & "','" & SqlText(wsw6e.Text) & "'," & Chr(13) & Chr(10) &
-                   "'" & B3H & "','" & BD1 & "','" & BD2 & "','" & BD3 & "','" & BD4 & "','" & B6H & "','" & BD5 & "','" & BD6 & "','" & BD7 & "'," & Chr(13) & Chr(10) &
-                   "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & Chr(13) & Chr(10) &
+                  "','" & SqlText(HXSYDFHQP) & "','" & SqlText(SCGFKSYWYFK) & "'," & vbCrLf &
+                   "'" & SqlText(FC) & "','" & SqlText(YZFQQ) & "','" & SqlText(YZFQS) & "','" & SqlText(YZFQQ48) & "'," & vbCrLf &
+                    "'" & SqlText(yw1.Text) & "','" & SqlText(yw1a.Text) & "','" & SqlText(yw1b.Text) & "','" & SqlText(yw1c.Text) & "','" & SqlText(yw2.Text) & "','" & SqlText(yw2a.Text) & "','" & SqlText(yw2b.Text) & "','" & SqlText(yw2c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(yw3.Text) & "','" & SqlText(yw3a.Text) & "','" & SqlText(yw3b.Text) & "','" & SqlText(yw3c.Text) & "','" & SqlText(yw4.Text) & "','" & SqlText(yw4a.Text) & "','" & SqlText(yw4b.Text) & "','" & SqlText(yw4c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(yw5.Text) & "','" & SqlText(yw5a.Text) & "','" & SqlText(yw5b.Text) & "','" & SqlText(yw5c.Text) & "','" & SqlText(yw6.Text) & "','" & SqlText(yw6a.Text) & "','" & SqlText(yw6b.Text) & "','" & SqlText(yw6c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(yw7.Text) & "','" & SqlText(yw7a.Text) & "','" & SqlText(yw7b.Text) & "','" & SqlText(yw7c.Text) & "','" & SqlText(yw8.Text) & "','" & SqlText(yw8a.Text) & "','" & SqlText(yw8b.Text) & "','" & SqlText(yw8c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(yw9.Text) & "','" & SqlText(yw9a.Text) & "','" & SqlText(yw9b.Text) & "','" & SqlText(yw9c.Text) & "','" & SqlText(yw10.Text) & "','" & SqlText(yw10a.Text) & "','" & SqlText(yw10b.Text) & "','" & SqlText(yw10c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(yw11.Text) & "','" & SqlText(yw11a.Text) & "','" & SqlText(yw11b.Text) & "','" & SqlText(yw11c.Text) & "','" & SqlText(yw12.Text) & "','" & SqlText(yw12a.Text) & "','" & SqlText(yw12b.Text) & "','" & SqlText(yw12c.Text) & "'," & vbCrLf &
+                  "'" & SqlText(XK) & "','" & SqlText(XC) & "','" & SqlText(GF) & "','" & SqlText(NS) & "','" & SqlText(WQ) & "','" & SqlText(CRBSI) & "','" & SqlText(CAUTI) & "','" & GRXK & "'," & vbCrLf &
+                   "'" & SqlText(grzd1.Text) & "','" & SqlText(NYSW1) & "','" & SqlText(YGSW1) & "','" & SqlText(wsw1a.Text) & "','" & SqlText(wsw1b.Text) & "','" & SqlText(wsw1c.Text) & "','" & SqlText(wsw1d.Text) & "','" & SqlText(wsw1e.Text) & "'," & vbCrLf &
+                   "'" & SqlText(grzd2.Text) & "','" & SqlText(NYSW2) & "','" & SqlText(YGSW2) & "','" & SqlText(wsw2a.Text) & "','" & SqlText(wsw2b.Text) & "','" & SqlText(wsw2c.Text) & "','" & SqlText(wsw2d.Text) & "','" & SqlText(wsw2e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd3.Text) & "','" & SqlText(NYSW3) & "','" & SqlText(YGSW3) & "','" & SqlText(wsw3a.Text) & "','" & SqlText(wsw3b.Text) & "','" & SqlText(wsw3c.Text) & "','" & SqlText(wsw3d.Text) & "','" & SqlText(wsw3e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd4.Text) & "','" & SqlText(NYSW4) & "','" & SqlText(YGSW4) & "','" & SqlText(wsw4a.Text) & "','" & SqlText(wsw4b.Text) & "','" & SqlText(wsw4c.Text) & "','" & SqlText(wsw4d.Text) & "','" & SqlText(wsw4e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd5.Text) & "','" & SqlText(NYSW5) & "','" & SqlText(YGSW5) & "','" & SqlText(wsw5a.Text) & "','" & SqlText(wsw5b.Text) & "','" & SqlText(wsw5c.Text) & "','" & SqlText(wsw5d.Text) & "','" & SqlText(wsw5e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd6.Text) & "','" & SqlText(NYSW6) & "','" & SqlText(YGSW6) & "','" & SqlText(wsw6a.Text) & "','" & SqlText(wsw6b.Text) & "','" & SqlText(wsw6c.Text) & "','" & SqlText(wsw6d.Text) & "','" & SqlText(wsw6e.Text) & "'," & vbCrLf &
+                   "'" & B3H & "','" & BD1 & "','" & BD2 & "','" & BD3 & "','" & BD4 & "','" & B6H & "','" & BD5 & "','" & BD6 & "','" & BD7 & "'," & vbCrLf &
+                   "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & vbCrLf &
                    "'" & SqlText(zd9.Text) & "','" & SqlText(zd10.Text) & "','" & SqlText(zd11.Text) & "','" & SqlText(zd12.Text) & "')"
             ' Only a record that the insert stored is reported saved and returns True.
             Yanzheng = DBOperate(sql) IsNot Nothing
