@@ -90,7 +90,7 @@ Public Class APACHE_II评分查询
     ''' </summary>
     Private Sub 统计()
         Dim Dfcs As Double = 0, f15cs As Double = 0, f10cs As Double = 0, f1015cs As Double = 0, f1520cs As Double = 0, f2025cs As Double = 0, f25cs As Double = 0
-        Dim R, Dfl, fl15, fl10, fl1015, fl1520, fl2025, Fl25 As Double
+        Dim Dfl, fl15, fl10, fl1015, fl1520, fl2025, Fl25 As Double
         Dfl = 0 : fl15 = 0 : fl10 = 0 : fl1015 = 0 : fl1520 = 0 : fl2025 = 0 : Fl25 = 0
         Dim I As Integer = 0
         For I = 0 To DataGridView1.Rows.Count - 1
@@ -131,7 +131,7 @@ Public Class APACHE_II评分查询
             Label5.Text = Dfcs
             ' The "#.##" pattern drops trailing zeros and the leading zero, so 18.50 shows as
             ' "18.5" and 0.5 as ".5".
-            RLabel.Text = Format(Dfl / Dfcs, "#.##").ToString
+            RLabel.Text = Format(Dfl / Dfcs, "#.##")
         End If
 
         If f15cs = 0 Then
@@ -143,8 +143,8 @@ Public Class APACHE_II评分查询
             ' This divides two TextBox strings, which late binding turns into numbers. Label5 must
             ' already hold the total set at 892, so the total has to be written before any band.
             ' Example: 40 scored rows with 8 in this band give 8 / 40 * 100 = 20, shown as "20".
-            Pf15bTB.Text = Format((Pf15aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf15cTB.Text = Format(fl15 / f15cs, "#.##").ToString
+            Pf15bTB.Text = Format((Pf15aTB.Text / Label5.Text) * 100, "#.##")
+            Pf15cTB.Text = Format(fl15 / f15cs, "#.##")
         End If
 
         If f10cs = 0 Then
@@ -153,8 +153,8 @@ Public Class APACHE_II评分查询
             Pf010cTB.Text = 0
         Else
             Pf010aTB.Text = f10cs
-            Pf010bTB.Text = Format((Pf010aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf010cTB.Text = Format(fl10 / f10cs, "#.##").ToString
+            Pf010bTB.Text = Format((Pf010aTB.Text / Label5.Text) * 100, "#.##")
+            Pf010cTB.Text = Format(fl10 / f10cs, "#.##")
         End If
 
         If f1015cs = 0 Then
@@ -163,8 +163,8 @@ Public Class APACHE_II评分查询
             Pf1015cTB.Text = 0
         Else
             Pf1015aTB.Text = f1015cs
-            Pf1015bTB.Text = Format((Pf1015aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf1015cTB.Text = Format(fl1015 / f1015cs, "#.##").ToString
+            Pf1015bTB.Text = Format((Pf1015aTB.Text / Label5.Text) * 100, "#.##")
+            Pf1015cTB.Text = Format(fl1015 / f1015cs, "#.##")
         End If
 
         If f1520cs = 0 Then
@@ -173,8 +173,8 @@ Public Class APACHE_II评分查询
             Pf1520cTB.Text = 0
         Else
             Pf1520aTB.Text = f1520cs
-            Pf1520bTB.Text = Format((Pf1520aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf1520cTB.Text = Format(fl1520 / f1520cs, "#.##").ToString
+            Pf1520bTB.Text = Format((Pf1520aTB.Text / Label5.Text) * 100, "#.##")
+            Pf1520cTB.Text = Format(fl1520 / f1520cs, "#.##")
         End If
 
         If f2025cs = 0 Then
@@ -183,8 +183,8 @@ Public Class APACHE_II评分查询
             Pf2025cTB.Text = 0
         Else
             Pf2025aTB.Text = f2025cs
-            Pf2025bTB.Text = Format((Pf2025aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf2025cTB.Text = Format(fl2025 / f2025cs, "#.##").ToString
+            Pf2025bTB.Text = Format((Pf2025aTB.Text / Label5.Text) * 100, "#.##")
+            Pf2025cTB.Text = Format(fl2025 / f2025cs, "#.##")
         End If
 
         If f25cs = 0 Then
@@ -193,8 +193,8 @@ Public Class APACHE_II评分查询
             Pf25cTB.Text = 0
         Else
             Pf25aTB.Text = f25cs
-            Pf25bTB.Text = Format((Pf25aTB.Text / Label5.Text) * 100, "#.##").ToString
-            Pf25cTB.Text = Format(Fl25 / f25cs, "#.##").ToString
+            Pf25bTB.Text = Format((Pf25aTB.Text / Label5.Text) * 100, "#.##")
+            Pf25cTB.Text = Format(Fl25 / f25cs, "#.##")
         End If
 
     End Sub
@@ -237,7 +237,7 @@ Public Class APACHE_II评分查询
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim I As Integer = DataGridView1.Rows.Count
+        Dim I As Integer
         For I = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(I).Selected = True Then
                 I = DataGridView1.Rows.Count + 1
@@ -278,10 +278,8 @@ Public Class APACHE_II评分查询
     ''' </summary>
     Private Sub HfButton_Click(sender As Object, e As EventArgs) Handles HfButton.Click
         Dim Path1 As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\ICU信息化系统数据备份\"
-        Dim di As DirectoryInfo = New DirectoryInfo(Path1)
         Dim Path2 As String = Application.StartupPath & "\database\apache.mdb"
         Dim filePath As String = Path1 & "apache.mdb"
-        Dim fi As FileInfo = New FileInfo(Path2)
         Dim fi1 As FileInfo = New FileInfo(filePath)
         If Not fi1.Exists Then
             MsgBox("没有在 我的文档\ICU信息化系统数据备份\ 中发现可以恢复的数据库！", vbCritical, "提示")
@@ -310,7 +308,6 @@ Public Class APACHE_II评分查询
         End If
         Dim Path2 As String = Application.StartupPath & "\database\apache.mdb"
         Dim filePath As String = Path1 & "apache.mdb"
-        Dim fi As FileInfo = New FileInfo(Path2)
         Dim fi1 As FileInfo = New FileInfo(filePath)
         If fi1.Exists Then
             Dim rs As MsgBoxResult = MsgBox("数据库备份文件已经存在" & vbCrLf & "数据库备份地址：我的文档\ICU信息化系统数据备份\" & vbCrLf & "数据库备份文件名：apache.mdb" & vbCrLf & "备份时间:" & fi1.LastWriteTime & vbCrLf & "是否替换？", MsgBoxStyle.YesNo, "警告")
@@ -327,7 +324,6 @@ Public Class APACHE_II评分查询
     ''' Import only reads a file named apache.mdb at the root of C:.
     ''' </summary>
     Private Sub DrButton_Click(sender As Object, e As EventArgs) Handles DrButton.Click
-        Dim Path1 As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\ICU信息化系统数据备份\"
         Dim Path2 As String = "c:/apache.mdb"
         Dim fi2 As FileInfo = New FileInfo(Path2)
         If Not fi2.Exists Then
@@ -366,8 +362,7 @@ Public Class APACHE_II评分查询
 
     Private Sub DyButton_Click(sender As Object, e As EventArgs) Handles DyButton.Click
         ' Preview needs at least one installed printer, so the method stops when there is none.
-        Dim pdlist As Printing.PrinterSettings.StringCollection = Printing.PrinterSettings.InstalledPrinters
-        If pdlist.Count <= 0 Then
+        If Printing.PrinterSettings.InstalledPrinters.Count <= 0 Then
             MsgBox("当前系统未安装打印，无法使用打印功能", vbExclamation, "提示")
             Exit Sub
         End If

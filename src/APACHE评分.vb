@@ -44,7 +44,6 @@ Public Class APACHE评分
         Return DBOperation2.DBOperate("SELECT 姓名,住院号,评估日期,年龄分,APS分,CHS分,评分,R值 FROM APACHE评分")
     End Function
     Private Sub xianshi()
-        Dim rows As Integer = DataGridView2.Rows.Count
         Dim i As Integer
         For i = 0 To DataGridView2.Rows.Count - 1
             ' Cell indexes follow the column order of the SELECT in LoadClass2 (2 date, 3 age
@@ -291,8 +290,6 @@ Public Class APACHE评分
                 Cr = 3
             Else : Cr = 4
             End If
-        Else
-            Cr = Cr
         End If
         Sumaps()
     End Sub
@@ -444,9 +441,7 @@ Public Class APACHE评分
             Exit Sub
         Else
             If BcButton.Text = "保存" Then
-                Dim str As String
-                str = ZyhTB.Text
-                Yanzheng(str)
+                Yanzheng(ZyhTB.Text)
             Else
                 GX()
             End If
@@ -548,9 +543,7 @@ Public Class APACHE评分
             ss2 = "是"
         Else : ss2 = ""
         End If
-        Dim dt As DataTable
         Dim sql As String
-        dt = DBOperation2.DBOperate("SELECT * FROM APACHE评分")
         ' The WHERE clause uses the same ZyhTB value as the SET list. Every row with that hospital
         ' number is overwritten, and the number itself cannot be changed here.
         sql = "UPDATE APACHE评分 SET 姓名='" & SqlText(XmTB.Text) & "',住院号='" & SqlText(ZyhTB.Text) & "',年龄 ='" & SqlText(NlTB.Text) & "',床号 ='" & SqlText(ChTB.Text) & "',评估日期 ='" & DateTimePicker1.Value.ToString("yyyy/MM/dd") & "',

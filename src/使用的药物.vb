@@ -45,6 +45,6 @@ Public Class 使用的药物
         Next
         数据录入.TextBox6.Text = count
         数据录入.TextBox7.Text = Math.Round(DDDs, 2)
-        数据录入.TextBox9.Text = (Format(((数据录入.TextBox7.Text / 数据录入.TextBox80.Text) * 100), "#.##").ToString)
+        数据录入.TextBox9.Text = Format(数据录入.TextBox7.Text / 数据录入.TextBox80.Text * 100, "#.##")
     End Sub
 End Class

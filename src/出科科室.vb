@@ -1,5 +1,4 @@
 Public Class 出科科室
-    Dim RowIndex As Integer
 
     ''' <summary>
     ''' The box of 数据录入 that the chosen department goes to; 入科科室 picks for ComboBox3.
@@ -24,7 +23,7 @@ Public Class 出科科室
         Return DBOperate("select 出科科室,拼音简码 from 出科科室列表 where 出科科室 like '%" & Keyword & "%'or 拼音简码 like '%" & Keyword & "%'")
     End Function
 
-    Function DataGridView1Click() As DataTable
+    Sub DataGridView1Click()
         Dim I As Integer
 
         '设置标签显示选中的完整值
@@ -39,7 +38,7 @@ Public Class 出科科室
             ' 出科科室_Closed compares against this exact text; change both together.
             Label5.Text = "无数据" '没有值写入标签
         End If
-    End Function
+    End Sub
 
     Private Sub 出科科室_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '窗体载入

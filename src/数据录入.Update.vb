@@ -230,10 +230,6 @@ Partial Public Class 数据录入
             g6 = ""
         End If
 
-        ' This query runs on every call before any check. It is issued even when validation stops
-        ' the save.
-        dbstr = "SELECT * FROM 基本信息"
-        DBOperate(dbstr)
         ' Only emptiness is tested on the four fields named in the message. Their content is not
         ' checked against any format.
         If TextBox3.Text = "" Or TextBox4.Text = "" Or TextBox5.Text = "" Or ComboBox3.Text = "" Then
@@ -291,9 +287,7 @@ Partial Public Class 数据录入
             ' The caption picks the path. With 保存, the number in TextBox2 goes to Yanzheng. Any
             ' other caption updates the existing row through gx.
             If Button1.Text = "保存" Then
-                Dim ZYH3 As String
-                ZYH3 = TextBox2.Text
-                Yanzheng(ZYH3)
+                Yanzheng(TextBox2.Text)
             Else
                 gx()
             End If

@@ -3,20 +3,16 @@ Partial Public Class 数据录入
 
     '数据区·begin
     Public Function yiliaozu() As DataTable  '医疗组
-        Dim dt3 As DataTable = DBOperate("SELECT *  FROM 医疗组")
-        Return dt3
+        Return DBOperate("SELECT *  FROM 医疗组")
     End Function
     Public Function ruyuankeshi() As DataTable  '入院科室
-        Dim dt4 As DataTable = DBOperate("SELECT 入科科室  FROM 入科科室列表")
-        Return dt4
+        Return DBOperate("SELECT 入科科室  FROM 入科科室列表")
     End Function
     Public Function chuyuankeshi() As DataTable  '出院科室
-        Dim dt5 As DataTable = DBOperate("SELECT 出科科室  FROM 出科科室列表")
-        Return dt5
+        Return DBOperate("SELECT 出科科室  FROM 出科科室列表")
     End Function
     Public Function DVT() As DataTable  'DVT预防措施
-        Dim dt7 As DataTable = DBOperate("SELECT *  FROM DVT")
-        Return dt7
+        Return DBOperate("SELECT *  FROM DVT")
     End Function
     '数据区·end
 
@@ -73,7 +69,7 @@ Partial Public Class 数据录入
         ' Usage is divided by the stay and scaled by 100, e.g. 30 over 3 days gives 1000. This
         ' runs only when DateTimePicker2 changes, not when DateTimePicker1 does.
         If TextBox7.Text <> "" Then
-            TextBox9.Text = (Format(((TextBox7.Text / TextBox80.Text) * 100), "#.##").ToString)
+            TextBox9.Text = Format(TextBox7.Text / TextBox80.Text * 100, "#.##")
         End If
     End Sub
 

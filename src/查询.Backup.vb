@@ -13,15 +13,13 @@ Partial Public Class 查询
 
         '写标题
         Dim i, j, k As Integer
-        j = 0
-        k = 0
         For i = 1 To jbxxDGV.Columns.Count
             ExcelWorkbook.worksheets(1).cells(1, i) = jbxxDGV.Columns(i - 1).HeaderCell.Value
         Next
         '写数据
         Dim myData(jbxxDGV.Rows.Count - 1, jbxxDGV.Columns.Count - 1) As Object
-        For j = 1 To jbxxDGV.Rows.Count Step +1
-            For k = 1 To jbxxDGV.Columns.Count Step +1
+        For j = 1 To jbxxDGV.Rows.Count
+            For k = 1 To jbxxDGV.Columns.Count
                 ' Guid values go to the sheet as text; other values pass through unchanged.
                 If (jbxxDGV.Item(k - 1, j - 1).Value.GetType().ToString() <> "System.Guid") Then
                     myData(j - 1, k - 1) = jbxxDGV.Item(k - 1, j - 1).Value
@@ -57,7 +55,6 @@ Partial Public Class 查询
         End If
         Dim newFilePath As String = Application.StartupPath & "\database\icu.mdb"
         Dim targetFilePath As String = targetPath & "icu.mdb"
-        Dim newdb As New System.IO.FileInfo(newFilePath)
         Dim targetdb As New System.IO.FileInfo(targetFilePath)
         If targetdb.Exists = True Then
             If MsgBox("数据库备份文件已经存在" & vbCrLf & "数据库备份地址：我的文档\ICU信息化系统数据备份\" & vbCrLf & "数据库备份文件名：icu.mdb" & vbCrLf & "备份时间:" & targetdb.LastWriteTime & vbCrLf & "是否替换？", MsgBoxStyle.YesNo, "警告") = MsgBoxResult.No Then
@@ -71,11 +68,9 @@ Partial Public Class 查询
 
     Private Sub HfButton_Click(sender As Object, e As EventArgs) Handles HfButton.Click
         Dim targetPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\ICU信息化系统数据备份\"
-        Dim TDD As New DirectoryInfo(targetPath)
 
         Dim newFilePath As String = Application.StartupPath & "\database\icu.mdb"
         Dim targetFilePath As String = targetPath & "icu.mdb"
-        Dim newdb As New System.IO.FileInfo(newFilePath)
         Dim targetdb As New System.IO.FileInfo(targetFilePath)
         If Not targetdb.Exists = True Then
             MsgBox("没有在 我的文档\ICU信息化系统数据备份\ 中发现可以恢复的数据库！", MsgBoxStyle.Critical, "提示")
@@ -96,8 +91,6 @@ Partial Public Class 查询
     End Sub
 
     Private Sub DrButton_Click(sender As Object, e As EventArgs) Handles DrButton.Click
-        Dim targetPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\ICU信息化系统数据备份\"
-
         ' The import source is always this fixed path at the root of drive C.
         Dim newFilePath As String = "c:/icu.mdb"
         Dim newdb As New System.IO.FileInfo(newFilePath)

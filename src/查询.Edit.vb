@@ -287,7 +287,7 @@ Partial Public Class 查询
         End If
         ' Runs whether or not a row was deleted, so the count also refreshes when the click does
         ' nothing else.
-        TextBox5.Text = CStr(jbxxDGV.Rows.GetRowCount(DataGridViewElementStates.Visible))
+        TextBox5.Text = jbxxDGV.Rows.GetRowCount(DataGridViewElementStates.Visible)
         统计()
     End Sub
     ''' <summary>

@@ -91,7 +91,7 @@ Partial Public Class 查询
         If CheckBox1.Checked = True And CheckBox3.Checked = True Then
             sql = "Select * from 基本信息 Where 入科日期 between  '" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "' and '" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "'" & " And 医疗组 like '%" & Replace(ComboBox1.Text, "'", "''") & "%' order by 入科日期 desc"
         End If
-        Return (DBOperate(sql))
+        Return DBOperate(sql)
     End Function
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, CheckBox1.CheckedChanged
         ' Where1 keeps whichever of the two filters is still checked.
@@ -145,7 +145,7 @@ Partial Public Class 查询
     Function jbxxKJCX() As System.Data.DataTable
         Dim sql As String
         sql = "select * from 基本信息 " + "where year(入科日期)= '" & Replace(Year.Text, "'", "''") & "' and " + "Month(入科日期) = '" & Replace(Month.Text, "'", "''") & "' order by 入科日期 desc "
-        Return (DBOperate(sql))
+        Return DBOperate(sql)
     End Function
 
 
@@ -179,7 +179,6 @@ Partial Public Class 查询
     End Sub
     Private Sub jbxxDGV_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles jbxxDGV.CellClick
         Dim i As Integer
-        i = jbxxDGV.Rows.Count
         For i = 0 To jbxxDGV.Rows.Count - 1
             If jbxxDGV.Rows(i).Selected() Then
                 ' Pushing i past the last index ends the loop once a selected row is found.

@@ -144,27 +144,27 @@ Partial Public Class 查询
             ' The divisor is the visible row count written to TextBox5 at load, not the live grid
             ' count, so it must be refreshed whenever the grid is reloaded. With 45 days over 10
             ' rows this shows "4.5"; "#.##" drops a leading zero, so 0.5 shows as ".5".
-            TextBox1.Text = Format(sum / CDbl(TextBox5.Text), "#.##").ToString()
+            TextBox1.Text = Format(sum / CDbl(TextBox5.Text), "#.##")
         End If
         If sum2 = 0 Then
             TextBox6.Text = 0
         Else
-            TextBox6.Text = Format(sum2 / CDbl(TextBox5.Text), "#.##").ToString()
+            TextBox6.Text = Format(sum2 / CDbl(TextBox5.Text), "#.##")
         End If
         If sum3 = 0 Then
             TextBox7.Text = 0
         Else
-            TextBox7.Text = Format(sum3 / CDbl(TextBox5.Text), "#.##").ToString()
+            TextBox7.Text = Format(sum3 / CDbl(TextBox5.Text), "#.##")
         End If
         If sum4 = 0 Then
             TextBox13.Text = 0
         Else
-            TextBox13.Text = Format(sum4 / CDbl(TextBox5.Text), "#.##").ToString()
+            TextBox13.Text = Format(sum4 / CDbl(TextBox5.Text), "#.##")
         End If
         If sum5 = 0 Then
             TextBox37.Text = 0
         Else
-            TextBox37.Text = Format(sum5 / CDbl(TextBox5.Text), "#.##").ToString()
+            TextBox37.Text = Format(sum5 / CDbl(TextBox5.Text), "#.##")
         End If
 
     End Sub

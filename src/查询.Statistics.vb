@@ -76,7 +76,7 @@ Partial Public Class 查询
         ' Double.
         Dim pf15ctotal, pf010ctotal, pf1015ctotal, pf1520ctotal, pf2025ctotal, pf25ctotal As Double
 
-        For i = 0 To jbxxDGV.Rows.Count - 1 Step +1
+        For i = 0 To jbxxDGV.Rows.Count - 1
             ' This is an exact string match, so a value with surrounding spaces is not counted as
             ' male.
             If jbxxDGV.Rows(i).Cells(3).Value.ToString = "男" Then
@@ -133,7 +133,7 @@ Partial Public Class 查询
             End If
             ' Counts rows whose outcome cell 11 is empty; a DBNull cell also reads as "". The
             ' count reaches the 48h-return denominator through TextBox36.
-            If jbxxDGV.Rows(i).Cells(11).Value.ToString.ToString = "" Then
+            If jbxxDGV.Rows(i).Cells(11).Value.ToString = "" Then
 
                 pss = pss + 1
             End If
@@ -290,7 +290,7 @@ Partial Public Class 查询
             ' The site cells are 82, 90, 98, 106, 114 and 122, one at the start of each of six
             ' 8-column blocks. Each cell is tested on its own, so one row can add to several site
             ' counts, or to the same count more than once.
-            For a = 82 To 122 Step +8
+            For a = 82 To 122 Step 8
 
                 If CheckBox4.Checked = False Then
                     If jbxxDGV.Rows(i).Cells(a).Value.ToString = grbw1L.Text Then
@@ -373,7 +373,7 @@ Partial Public Class 查询
             ' The pathogen cells sit 3 to 7 columns into each 8-column block: block 82 gives
             ' 85–89. The later loops cover 93–97, 101–105, 109–113, 117–121 and 125–129. The six
             ' blocks end at 129, just before the bundle cells 130–138.
-            For b = 85 To 89 Step +1
+            For b = 85 To 89
 
                 If CheckBox4.Checked = False Then
                     If jbxxDGV.Rows(i).Cells(b).Value.ToString = zbj1L.Text Then
@@ -457,7 +457,7 @@ Partial Public Class 查询
 
 
             ' Same tests as the 85–89 loop, applied to the second block's pathogen cells.
-            For b = 93 To 97 Step +1
+            For b = 93 To 97
                 If CheckBox4.Checked = False Then
                     If jbxxDGV.Rows(i).Cells(b).Value.ToString = zbj1L.Text Then
                         zbj1total = zbj1total + 1
@@ -614,7 +614,7 @@ Partial Public Class 查询
             Next
 
             ' Same tests, applied to the fourth block's pathogen cells.
-            For b = 109 To 113 Step +1
+            For b = 109 To 113
                 If CheckBox4.Checked = False Then
 
                     If jbxxDGV.Rows(i).Cells(b).Value.ToString = zbj1L.Text Then
@@ -693,7 +693,7 @@ Partial Public Class 查询
             Next
 
             ' Same tests, applied to the fifth block's pathogen cells.
-            For b = 117 To 121 Step +1
+            For b = 117 To 121
                 If CheckBox4.Checked = False Then
 
                     If jbxxDGV.Rows(i).Cells(b).Value.ToString = zbj1L.Text Then
@@ -772,7 +772,7 @@ Partial Public Class 查询
             Next
 
             ' Same tests, applied to the sixth block's pathogen cells, which end at 129.
-            For b = 125 To 129 Step +1
+            For b = 125 To 129
                 If CheckBox4.Checked = False Then
 
                     If jbxxDGV.Rows(i).Cells(b).Value.ToString = zbj1L.Text Then
@@ -873,17 +873,17 @@ Partial Public Class 查询
             TextBox8.Text = outhosp
             ' The division works on text-box contents, which VB converts to Double. A non-numeric
             ' TextBox5 throws InvalidCastException.
-            TextBox9.Text = Format(TextBox8.Text / TextBox5.Text * 100, "#.##").ToString
+            TextBox9.Text = Format(TextBox8.Text / TextBox5.Text * 100, "#.##")
             ' TextBox10 divides the rate just written to TextBox9, not the raw count, by TextBox7.
             ' Example: a rate of 12.5 over 25 gives 50.
-            TextBox10.Text = "" & Format(TextBox9.Text / TextBox7.Text * 100, "#.##").ToString
+            TextBox10.Text = Format(TextBox9.Text / TextBox7.Text * 100, "#.##")
         End If
         If toicutotal = 0 Then
             TextBox11.Text = 0
             TextBox12.Text = 0
         Else
             TextBox11.Text = toicutotal
-            TextBox12.Text = Format(TextBox11.Text / TextBox5.Text * 100, "#.##").ToString
+            TextBox12.Text = Format(TextBox11.Text / TextBox5.Text * 100, "#.##")
         End If
         If nomd = 0 Then
             TextBox14.Text = 0
@@ -894,7 +894,7 @@ Partial Public Class 查询
             ' first. The same order rule applies to grxxk0, TextBox24, TextBox26, TextBox36 and
             ' gr1 below. Each is read as a denominator after being written, and it holds "0" when
             ' its own count was zero.
-            TextBox15.Text = "" & Format(TextBox14.Text / TextBox11.Text * 100, "#.##").ToString
+            TextBox15.Text = Format(TextBox14.Text / TextBox11.Text * 100, "#.##")
         End If
 
         ' Unchecked, TextBox16 holds the rows whose cell 15 is not "无". Example: 40 in TextBox5
@@ -902,14 +902,14 @@ Partial Public Class 查询
         ' as it is.
         If CheckBox2.Checked = False Then
             TextBox16.Text = TextBox5.Text - nw48rzkm
-            TextBox17.Text = Format(TextBox16.Text / TextBox5.Text * 100, "#.##").ToString
+            TextBox17.Text = Format(TextBox16.Text / TextBox5.Text * 100, "#.##")
         ElseIf nw48rzkm = 0 Then
             TextBox16.Text = 0
             TextBox17.Text = 0
 
         Else
             TextBox16.Text = nw48rzkm
-            TextBox17.Text = "" & Format(TextBox16.Text / TextBox5.Text * 100, "#.##").ToString
+            TextBox17.Text = Format(TextBox16.Text / TextBox5.Text * 100, "#.##")
         End If
         ' grxxk0 is the denominator for all bundle, sex and age rates below, so it must be written
         ' before them. The Bundle1 and Bundle6 fields set here are written again just below from
@@ -923,7 +923,7 @@ Partial Public Class 查询
             Bundle16.Text = 0
         Else
             grxxk0.Text = grtotal
-            grxxk1.Text = "" & Format(grxxk0.Text / TextBox5.Text * 100, "#.##").ToString
+            grxxk1.Text = Format(grxxk0.Text / TextBox5.Text * 100, "#.##")
         End If
         If Bundle1a = 0 Then
             Bundle1.Text = 0
@@ -932,42 +932,42 @@ Partial Public Class 查询
             Bundle16.Text = 0
         Else
             Bundle1.Text = Bundle1a
-            Bundle11.Text = "" & Format(Bundle1.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle11.Text = Format(Bundle1.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle6a = 0 Then
             Bundle6.Text = 0
             Bundle16.Text = 0
         Else
             Bundle6.Text = Bundle6a
-            Bundle16.Text = "" & Format(Bundle6.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle16.Text = Format(Bundle6.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle2a = 0 Then
             Bundle2.Text = 0
             Bundle12.Text = 0
         Else
             Bundle2.Text = Bundle2a
-            Bundle12.Text = "" & Format(Bundle2.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle12.Text = Format(Bundle2.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle3a = 0 Then
             Bundle3.Text = 0
             Bundle13.Text = 0
         Else
             Bundle3.Text = Bundle3a
-            Bundle13.Text = "" & Format(Bundle3.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle13.Text = Format(Bundle3.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle4a = 0 Then
             Bundle4.Text = 0
             Bundle14.Text = 0
         Else
             Bundle4.Text = Bundle4a
-            Bundle14.Text = "" & Format(Bundle4.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle14.Text = Format(Bundle4.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle5a = 0 Then
             Bundle5.Text = 0
             Bundle15.Text = 0
         Else
             Bundle5.Text = Bundle5a
-            Bundle15.Text = "" & Format(Bundle5.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle15.Text = Format(Bundle5.Text / grxxk0.Text * 100, "#.##")
 
         End If
         If Bundle7a = 0 Then
@@ -976,29 +976,29 @@ Partial Public Class 查询
         Else
             Bundle7.Text = Bundle7a
 
-            Bundle17.Text = "" & Format(Bundle7.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle17.Text = Format(Bundle7.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle8a = 0 Then
             Bundle8.Text = 0
             Bundle18.Text = 0
         Else
             Bundle8.Text = Bundle8a
-            Bundle18.Text = "" & Format(Bundle8.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle18.Text = Format(Bundle8.Text / grxxk0.Text * 100, "#.##")
         End If
         If Bundle9a = 0 Then
             Bundle9.Text = 0
             Bundle19.Text = 0
         Else
             Bundle9.Text = Bundle9a
-            Bundle19.Text = "" & Format(Bundle9.Text / grxxk0.Text * 100, "#.##").ToString
+            Bundle19.Text = Format(Bundle9.Text / grxxk0.Text * 100, "#.##")
 
         End If
         rqfb1.Text = grmale
         rqfb2.Text = grfemale
         ' The sex rates are formatted first and then forced to 0 below, because "#.##" turns a
         ' zero into an empty string.
-        rqfb11.Text = "" & Format(rqfb1.Text / grxxk0.Text * 100, "#.##").ToString
-        rqfb12.Text = "" & Format(rqfb2.Text / grxxk0.Text * 100, "#.##").ToString
+        rqfb11.Text = Format(rqfb1.Text / grxxk0.Text * 100, "#.##")
+        rqfb12.Text = Format(rqfb2.Text / grxxk0.Text * 100, "#.##")
         If rqfb1.Text = 0 Then
             rqfb11.Text = 0
         End If
@@ -1010,56 +1010,56 @@ Partial Public Class 查询
             rqfb13.Text = 0
         Else
             rqfb3.Text = grage18
-            rqfb13.Text = "" & Format(rqfb3.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb13.Text = Format(rqfb3.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage1830 = 0 Then
             rqfb4.Text = 0
             rqfb14.Text = 0
         Else
             rqfb4.Text = grage1830
-            rqfb14.Text = "" & Format(rqfb4.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb14.Text = Format(rqfb4.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage3140 = 0 Then
             rqfb5.Text = 0
             rqfb15.Text = 0
         Else
             rqfb5.Text = grage3140
-            rqfb15.Text = "" & Format(rqfb5.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb15.Text = Format(rqfb5.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage4150 = 0 Then
             rqfb6.Text = 0
             rqfb16.Text = 0
         Else
             rqfb6.Text = grage4150
-            rqfb16.Text = "" & Format(rqfb6.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb16.Text = Format(rqfb6.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage5160 = 0 Then
             rqfb7.Text = 0
             rqfb17.Text = 0
         Else
             rqfb7.Text = grage5160
-            rqfb17.Text = "" & Format(rqfb7.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb17.Text = Format(rqfb7.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage6170 = 0 Then
             rqfb8.Text = 0
             rqfb18.Text = 0
         Else
             rqfb8.Text = grage6170
-            rqfb18.Text = "" & Format(rqfb8.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb18.Text = Format(rqfb8.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage7180 = 0 Then
             rqfb9.Text = 0
             rqfb19.Text = 0
         Else
             rqfb9.Text = grage7180
-            rqfb19.Text = "" & Format(rqfb9.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb19.Text = Format(rqfb9.Text / grxxk0.Text * 100, "#.##")
         End If
         If grage80 = 0 Then
             rqfb10.Text = 0
             rqfb20.Text = 0
         Else
             rqfb10.Text = grage80
-            rqfb20.Text = "" & Format(rqfb10.Text / grxxk0.Text * 100, "#.##").ToString
+            rqfb20.Text = Format(rqfb10.Text / grxxk0.Text * 100, "#.##")
         End If
         ' TextBox26 to TextBox29 are zeroed here, but the two blocks below write them again from
         ' their own counts.
@@ -1072,7 +1072,7 @@ Partial Public Class 查询
             TextBox29.Text = 0
         Else
             TextBox24.Text = ventilatortmd
-            TextBox25.Text = "" & Format(TextBox24.Text / TextBox5.Text * 100, "#.##").ToString
+            TextBox25.Text = Format(TextBox24.Text / TextBox5.Text * 100, "#.##")
         End If
         If rqf = 0 Then
             TextBox26.Text = 0
@@ -1080,7 +1080,7 @@ Partial Public Class 查询
         Else
             TextBox26.Text = rqf '拔管
             ' The extubation rate is taken over the ventilated count in TextBox24.
-            TextBox27.Text = "" & Format(TextBox26.Text / TextBox24.Text * 100, "#.##").ToString '拔管
+            TextBox27.Text = Format(TextBox26.Text / TextBox24.Text * 100, "#.##") '拔管
         End If
         If rqflg = 0 Then
             TextBox28.Text = 0
@@ -1090,7 +1090,7 @@ Partial Public Class 查询
             TextBox28.Text = rqflg '非计划拔管
             ' The unplanned-extubation rate is taken over the extubation count in TextBox26, not
             ' over all patients.
-            TextBox29.Text = "" & Format(TextBox28.Text / TextBox26.Text * 100, "#.##").ToString
+            TextBox29.Text = Format(TextBox28.Text / TextBox26.Text * 100, "#.##")
         End If
         If rqf24rqrc = 0 Then
             TextBox30.Text = 0
@@ -1098,7 +1098,7 @@ Partial Public Class 查询
         Else
             TextBox30.Text = rqf24rqrc '48h再插管
             ' The 48h reintubation rate also uses TextBox26 as its denominator.
-            TextBox31.Text = "" & Format(TextBox30.Text / TextBox26.Text * 100, "#.##").ToString '48h再插管占比
+            TextBox31.Text = Format(TextBox30.Text / TextBox26.Text * 100, "#.##") '48h再插管占比
         End If
 
 
@@ -1108,7 +1108,7 @@ Partial Public Class 查询
         Else
             TextBox32.Text = rqfzr4d '非计划入住ICU
             ' The unplanned-admission rate is taken over the full total in TextBox5.
-            TextBox33.Text = "" & Format(TextBox32.Text / TextBox5.Text * 100, "#.##").ToString '非计划入住ICU占比
+            TextBox33.Text = Format(TextBox32.Text / TextBox5.Text * 100, "#.##") '非计划入住ICU占比
         End If
         If rqf48chicu = 0 Then
             TextBox34.Text = 0
@@ -1118,7 +1118,7 @@ Partial Public Class 查询
             ' The 48h-return rate uses a reduced denominator: the total in TextBox5, minus the
             ' rows whose outcome cell 11 is empty (TextBox36), minus deaths. Example: 40 rows, 6
             ' empty outcomes and 4 deaths give 30, so 3 returns give 10.
-            TextBox35.Text = "" & Format(TextBox34.Text / (TextBox5.Text - TextBox36.Text - outhospmd) * 100, "#.##").ToString '48h重返ICU
+            TextBox35.Text = Format(TextBox34.Text / (TextBox5.Text - TextBox36.Text - outhospmd) * 100, "#.##") '48h重返ICU
         End If
 
         If rqf48rqrc = 0 Then
@@ -1133,10 +1133,10 @@ Partial Public Class 查询
             pf15cTB.Text = 0
         Else
             pf15aTB.Text = pf15atotal '15分以上人数
-            pf15bTB.Text = "" & Format(pf15aTB.Text / TextBox5.Text * 100, "#.##").ToString '15分以上占比
+            pf15bTB.Text = Format(pf15aTB.Text / TextBox5.Text * 100, "#.##") '15分以上占比
             ' The mean uses the accumulated Double totals, not the formatted fields. Example:
             ' scores 16, 18 and 23 give 57 / 3 = 19.
-            pf15cTB.Text = "" & Format(pf15ctotal / pf15atotal, "#.##").ToString '15分以上平均值
+            pf15cTB.Text = Format(pf15ctotal / pf15atotal, "#.##") '15分以上平均值
         End If
         If pf010total = 0 Then
             pf010aTB.Text = 0
@@ -1144,8 +1144,8 @@ Partial Public Class 查询
             pf010cTB.Text = 0
         Else
             pf010aTB.Text = pf010total '0-10分人数
-            pf010bTB.Text = "" & Format(pf010aTB.Text / TextBox5.Text * 100, "#.##").ToString '0-10分占比
-            pf010cTB.Text = "" & Format(pf010ctotal / pf010total, "#.##").ToString '0-10分平均值
+            pf010bTB.Text = Format(pf010aTB.Text / TextBox5.Text * 100, "#.##") '0-10分占比
+            pf010cTB.Text = Format(pf010ctotal / pf010total, "#.##") '0-10分平均值
         End If
         If pf1015total = 0 Then
             pf1015aTB.Text = 0
@@ -1153,8 +1153,8 @@ Partial Public Class 查询
             pf1015cTB.Text = 0
         Else
             pf1015aTB.Text = pf1015total '10-15分人数
-            pf1015bTB.Text = "" & Format(pf1015aTB.Text / TextBox5.Text * 100, "#.##").ToString '10-15分占比
-            pf1015cTB.Text = "" & Format(pf1015ctotal / pf1015total, "#.##").ToString '10-15分平均值
+            pf1015bTB.Text = Format(pf1015aTB.Text / TextBox5.Text * 100, "#.##") '10-15分占比
+            pf1015cTB.Text = Format(pf1015ctotal / pf1015total, "#.##") '10-15分平均值
         End If
         If pf1520atotal = 0 Then
             pf1520aTB.Text = 0
@@ -1162,8 +1162,8 @@ Partial Public Class 查询
             pf1520cTB.Text = 0
         Else
             pf1520aTB.Text = pf1520atotal '15-20分人数
-            pf1520bTB.Text = "" & Format(pf1520aTB.Text / TextBox5.Text * 100, "#.##").ToString '15-20分占比
-            pf1520cTB.Text = "" & Format(pf1520ctotal / pf1520atotal, "#.##").ToString '15-20分平均值
+            pf1520bTB.Text = Format(pf1520aTB.Text / TextBox5.Text * 100, "#.##") '15-20分占比
+            pf1520cTB.Text = Format(pf1520ctotal / pf1520atotal, "#.##") '15-20分平均值
         End If
         If pf2025atotal = 0 Then
             pf2025aTB.Text = 0
@@ -1171,8 +1171,8 @@ Partial Public Class 查询
             pf2025cTB.Text = 0
         Else
             pf2025aTB.Text = pf2025atotal '20-25分人数
-            pf2025bTB.Text = "" & Format(pf2025aTB.Text / TextBox5.Text * 100, "#.##").ToString '20-25分占比
-            pf2025cTB.Text = "" & Format(pf2025ctotal / pf2025atotal, "#.##").ToString '20-25分平均值
+            pf2025bTB.Text = Format(pf2025aTB.Text / TextBox5.Text * 100, "#.##") '20-25分占比
+            pf2025cTB.Text = Format(pf2025ctotal / pf2025atotal, "#.##") '20-25分平均值
         End If
         If pf25atotal = 0 Then
             pf25aTB.Text = 0
@@ -1180,8 +1180,8 @@ Partial Public Class 查询
             pf25cTB.Text = 0
         Else
             pf25aTB.Text = pf25atotal '25分以上人数
-            pf25bTB.Text = "" & Format(pf25aTB.Text / TextBox5.Text * 100, "#.##").ToString '25分以上占比
-            pf25cTB.Text = "" & Format(pf25ctotal / pf25atotal, "#.##").ToString '25分以上平均值
+            pf25bTB.Text = Format(pf25aTB.Text / TextBox5.Text * 100, "#.##") '25分以上占比
+            pf25cTB.Text = Format(pf25ctotal / pf25atotal, "#.##") '25分以上平均值
         End If
 
         If grhkmd1 = 0 Then
@@ -1191,7 +1191,7 @@ Partial Public Class 查询
             gr1.Text = grhkmd1 '感染总
             ' The infection, healthcare-associated and resistance rates are all taken over
             ' TextBox5.
-            gr11.Text = "" & Format(gr1.Text / TextBox5.Text * 100, "#.##").ToString
+            gr11.Text = Format(gr1.Text / TextBox5.Text * 100, "#.##")
 
         End If
         If grhkmd2 = 0 Then
@@ -1199,7 +1199,7 @@ Partial Public Class 查询
             gr12.Text = 0
         Else
             gr2.Text = grhkmd2 'HAI
-            gr12.Text = "" & Format(gr2.Text / TextBox5.Text * 100, "#.##").ToString
+            gr12.Text = Format(gr2.Text / TextBox5.Text * 100, "#.##")
 
         End If
         If grhkmd3 = 0 Then
@@ -1207,7 +1207,7 @@ Partial Public Class 查询
             gr13.Text = 0
         Else
             gr3.Text = grhkmd3 '耐药
-            gr13.Text = "" & Format(gr3.Text / TextBox5.Text * 100, "#.##").ToString
+            gr13.Text = Format(gr3.Text / TextBox5.Text * 100, "#.##")
 
         End If
         If grbw1 = 0 Then
@@ -1218,77 +1218,77 @@ Partial Public Class 查询
             ' Site and pathogen rates are taken over gr1, the cell-75 count. One row can add to
             ' several sites, so these rates can sum to more than 100. Example: 8 matches over 10
             ' gives 80.
-            grbw1b.Text = "" & Format(grbw1a.Text / gr1.Text * 100, "#.##").ToString
+            grbw1b.Text = Format(grbw1a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw2 = 0 Then
             grbw2a.Text = 0
             grbw2b.Text = 0
         Else
             grbw2a.Text = grbw2
-            grbw2b.Text = "" & Format(grbw2a.Text / gr1.Text * 100, "#.##").ToString
+            grbw2b.Text = Format(grbw2a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw3 = 0 Then
             grbw3a.Text = 0
             grbw3b.Text = 0
         Else
             grbw3a.Text = grbw3
-            grbw3b.Text = "" & Format(grbw3a.Text / gr1.Text * 100, "#.##").ToString
+            grbw3b.Text = Format(grbw3a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw4 = 0 Then
             grbw4a.Text = 0
             grbw4b.Text = 0
         Else
             grbw4a.Text = grbw4
-            grbw4b.Text = "" & Format(grbw4a.Text / gr1.Text * 100, "#.##").ToString
+            grbw4b.Text = Format(grbw4a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw5 = 0 Then
             grbw5a.Text = 0
             grbw5b.Text = 0
         Else
             grbw5a.Text = grbw5
-            grbw5b.Text = "" & Format(grbw5a.Text / gr1.Text * 100, "#.##").ToString
+            grbw5b.Text = Format(grbw5a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw6 = 0 Then
             grbw6a.Text = 0
             grbw6b.Text = 0
         Else
             grbw6a.Text = grbw6
-            grbw6b.Text = "" & Format(grbw6a.Text / gr1.Text * 100, "#.##").ToString
+            grbw6b.Text = Format(grbw6a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw7 = 0 Then
             grbw7a.Text = 0
             grbw7b.Text = 0
         Else
             grbw7a.Text = grbw7
-            grbw7b.Text = "" & Format(grbw7a.Text / gr1.Text * 100, "#.##").ToString
+            grbw7b.Text = Format(grbw7a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw8 = 0 Then
             grbw8a.Text = 0
             grbw8b.Text = 0
         Else
             grbw8a.Text = grbw8
-            grbw8b.Text = "" & Format(grbw8a.Text / gr1.Text * 100, "#.##").ToString
+            grbw8b.Text = Format(grbw8a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw9 = 0 Then
             grbw9a.Text = 0
             grbw9b.Text = 0
         Else
             grbw9a.Text = grbw9
-            grbw9b.Text = "" & Format(grbw9a.Text / gr1.Text * 100, "#.##").ToString
+            grbw9b.Text = Format(grbw9a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw10 = 0 Then
             grbw10a.Text = 0
             grbw10b.Text = 0
         Else
             grbw10a.Text = grbw10
-            grbw10b.Text = "" & Format(grbw10a.Text / gr1.Text * 100, "#.##").ToString
+            grbw10b.Text = Format(grbw10a.Text / gr1.Text * 100, "#.##")
         End If
         If grbw11 = 0 Then
             grbw11a.Text = 0
             grbw11b.Text = 0
         Else
             grbw11a.Text = grbw11
-            grbw11b.Text = "" & Format(grbw11a.Text / gr1.Text * 100, "#.##").ToString
+            grbw11b.Text = Format(grbw11a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj1total = 0 Then
             zbj1a.Text = 0
@@ -1297,70 +1297,70 @@ Partial Public Class 查询
             zbj1a.Text = zbj1total
             ' Pathogen rates share gr1 with the site rates, and each of a row's thirty pathogen
             ' cells can add one match.
-            zbj1b.Text = "" & Format(zbj1a.Text / gr1.Text * 100, "#.##").ToString
+            zbj1b.Text = Format(zbj1a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj2total = 0 Then
             zbj2a.Text = 0
             zbj2b.Text = 0
         Else
             zbj2a.Text = zbj2total
-            zbj2b.Text = "" & Format(zbj2a.Text / gr1.Text * 100, "#.##").ToString
+            zbj2b.Text = Format(zbj2a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj3total = 0 Then
             zbj3a.Text = 0
             zbj3b.Text = 0
         Else
             zbj3a.Text = zbj3total
-            zbj3b.Text = "" & Format(zbj3a.Text / gr1.Text * 100, "#.##").ToString
+            zbj3b.Text = Format(zbj3a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj4total = 0 Then
             zbj4a.Text = 0
             zbj4b.Text = 0
         Else
             zbj4a.Text = zbj4total
-            zbj4b.Text = "" & Format(zbj4a.Text / gr1.Text * 100, "#.##").ToString
+            zbj4b.Text = Format(zbj4a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj5total = 0 Then
             zbj5a.Text = 0
             zbj5b.Text = 0
         Else
             zbj5a.Text = zbj5total
-            zbj5b.Text = "" & Format(zbj5a.Text / gr1.Text * 100, "#.##").ToString
+            zbj5b.Text = Format(zbj5a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj6total = 0 Then
             zbj6a.Text = 0
             zbj6b.Text = 0
         Else
             zbj6a.Text = zbj6total
-            zbj6b.Text = "" & Format(zbj6a.Text / gr1.Text * 100, "#.##").ToString
+            zbj6b.Text = Format(zbj6a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj7total = 0 Then
             zbj7a.Text = 0
             zbj7b.Text = 0
         Else
             zbj7a.Text = zbj7total
-            zbj7b.Text = "" & Format(zbj7a.Text / gr1.Text * 100, "#.##").ToString
+            zbj7b.Text = Format(zbj7a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj8total = 0 Then
             zbj8a.Text = 0
             zbj8b.Text = 0
         Else
             zbj8a.Text = zbj8total
-            zbj8b.Text = "" & Format(zbj8a.Text / gr1.Text * 100, "#.##").ToString
+            zbj8b.Text = Format(zbj8a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj9total = 0 Then
             zbj9a.Text = 0
             zbj9b.Text = 0
         Else
             zbj9a.Text = zbj9total
-            zbj9b.Text = "" & Format(zbj9a.Text / gr1.Text * 100, "#.##").ToString
+            zbj9b.Text = Format(zbj9a.Text / gr1.Text * 100, "#.##")
         End If
         If zbj10total = 0 Then
             zbj10a.Text = 0
             zbj10b.Text = 0
         Else
             zbj10a.Text = zbj10total
-            zbj10b.Text = "" & Format(zbj10a.Text / gr1.Text * 100, "#.##").ToString
+            zbj10b.Text = Format(zbj10a.Text / gr1.Text * 100, "#.##")
         End If
 
     End Sub
