@@ -111,7 +111,7 @@ Partial Public Class 数据录入
             CheckBox23.Enabled = True
         Else
             ' The boxes are cleared before they are disabled, so a disabled box never keeps a tick
-            ' that would be saved as SFSDHXN, JBXKM or YJSWZLH.
+            ' that would be saved as 拔管, 非计划拔管 or 48h再插管.
             CheckBox21.Checked = False
             CheckBox22.Checked = False
             CheckBox23.Checked = False
@@ -140,39 +140,40 @@ Partial Public Class 数据录入
     ' </param>
     Public Function Yanzheng(ByVal str As String) As Boolean
         ' Assigning the Integer 0 to a String gives "0". So each flag below holds its checkbox
-        ' caption when ticked and "0" when not, down to SCGFKSYWYFK.
-        Dim FC, XK, XC, GF, NS, WQ As String
+        ' caption when ticked and "0" when not, down to 重返ICU48h. Each is named after its column;
+        ' 休克 goes to 感染性休克.
+        Dim 抗菌药物, 病原送检, 是否感染, 院感, 耐药, VAP As String
         If CheckBox1.Checked = True Then
-            FC = CheckBox1.Text
+            抗菌药物 = CheckBox1.Text
         Else
-            FC = 0
+            抗菌药物 = 0
         End If
         If CheckBox8.Checked = True Then
-            XK = CheckBox8.Text
+            病原送检 = CheckBox8.Text
         Else
-            XK = 0
+            病原送检 = 0
         End If
         If CheckBox2.Checked = True Then
-            XC = CheckBox2.Text
+            是否感染 = CheckBox2.Text
         Else
-            XC = 0
+            是否感染 = 0
         End If
         If CheckBox3.Checked = True Then
-            GF = CheckBox3.Text
+            院感 = CheckBox3.Text
         Else
-            GF = 0
+            院感 = 0
         End If
         If CheckBox4.Checked = True Then
-            NS = CheckBox4.Text
+            耐药 = CheckBox4.Text
         Else
-            NS = 0
+            耐药 = 0
         End If
         If CheckBox5.Checked = True Then
-            WQ = CheckBox5.Text
+            VAP = CheckBox5.Text
         Else
-            WQ = 0
+            VAP = 0
         End If
-        Dim CRBSI, CAUTI, GRXK As String
+        Dim CRBSI, CAUTI, 休克 As String
         If CheckBox6.Checked = True Then
             CRBSI = CheckBox6.Text
         Else
@@ -184,182 +185,182 @@ Partial Public Class 数据录入
             CAUTI = 0
         End If
         If CheckBox10.Checked = True Then
-            ' GRXK, B3H, B6H and BD1 to BD7 go into the INSERT without SqlText. They must only
-            ' hold values with no single quote, as "是" and "0" are.
-            GRXK = "是"
+            ' 休克, Bundle3H, Bundle6H and the bundle steps go into the INSERT without SqlText. They
+            ' must only hold values with no single quote, as "是" and "0" are.
+            休克 = "是"
         Else
-            GRXK = 0
+            休克 = 0
         End If
-        ' bundle1 to bundle4 are saved in the 3-hour group after B3H, and bundle5 to bundle7 in
-        ' the 6-hour group after B6H.
-        Dim B3H, B6H, BD1, BD2, BD3, BD4, BD5, BD6, BD7 As String
+        ' bundle1 to bundle4 are saved in the 3-hour group after Bundle3H, and bundle5 to bundle7 in
+        ' the 6-hour group after Bundle6H.
+        Dim Bundle3H, Bundle6H, Bundle3H1, Bundle3H2, Bundle3H3, Bundle3H4, Bundle6H1, Bundle6H2, Bundle6H3 As String
         If CheckBox11.Checked = True Then
-            B3H = "是"
+            Bundle3H = "是"
         Else
-            B3H = 0
+            Bundle3H = 0
         End If
         If CheckBox12.Checked = True Then
-            B6H = "是"
+            Bundle6H = "是"
         Else
-            B6H = 0
+            Bundle6H = 0
         End If
         If bundle1.Checked = True Then
-            BD1 = "是"
+            Bundle3H1 = "是"
         Else
-            BD1 = 0
+            Bundle3H1 = 0
         End If
         If bundle2.Checked = True Then
-            BD2 = "是"
+            Bundle3H2 = "是"
         Else
-            BD2 = 0
+            Bundle3H2 = 0
         End If
         If bundle3.Checked = True Then
-            BD3 = "是"
+            Bundle3H3 = "是"
         Else
-            BD3 = 0
+            Bundle3H3 = 0
         End If
         If bundle4.Checked = True Then
-            BD4 = "是"
+            Bundle3H4 = "是"
         Else
-            BD4 = 0
+            Bundle3H4 = 0
         End If
         If bundle5.Checked = True Then
-            BD5 = "是"
+            Bundle6H1 = "是"
         Else
-            BD5 = 0
+            Bundle6H1 = 0
         End If
         If bundle6.Checked = True Then
-            BD6 = "是"
+            Bundle6H2 = "是"
         Else
-            BD6 = 0
+            Bundle6H2 = 0
         End If
         If bundle7.Checked = True Then
-            BD7 = "是"
+            Bundle6H3 = "是"
         Else
-            BD7 = 0
+            Bundle6H3 = 0
         End If
-        Dim SFHBZ, SFSDHXN, JBXKM, YJSWZLH, HXSYDFHQP, SCGFKSYWYFK As String
-        Dim YZFQQ, YZFQS, YZFQQ48 As String
+        Dim 人工气道, 拔管, 非计划拔管, 再插管48h, 非计划转入ICU, 重返ICU48h As String
+        Dim 药物数, DDDs, AUD As String
         If CheckBox20.Checked = True Then
-            SFHBZ = CheckBox20.Text
+            人工气道 = CheckBox20.Text
         Else
-            SFHBZ = 0
+            人工气道 = 0
         End If
         If CheckBox21.Checked = True Then
-            SFSDHXN = CheckBox21.Text
+            拔管 = CheckBox21.Text
         Else
-            SFSDHXN = 0
+            拔管 = 0
         End If
         If CheckBox22.Checked = True Then
-            JBXKM = CheckBox22.Text
+            非计划拔管 = CheckBox22.Text
         Else
-            JBXKM = 0
+            非计划拔管 = 0
         End If
         If CheckBox23.Checked = True Then
-            YJSWZLH = CheckBox23.Text
+            再插管48h = CheckBox23.Text
         Else
-            YJSWZLH = 0
+            再插管48h = 0
         End If
         If CheckBox30.Checked = True Then
-            HXSYDFHQP = CheckBox30.Text
+            非计划转入ICU = CheckBox30.Text
         Else
-            HXSYDFHQP = 0
+            非计划转入ICU = 0
         End If
         If CheckBox31.Checked = True Then
-            SCGFKSYWYFK = CheckBox31.Text
+            重返ICU48h = CheckBox31.Text
         Else
-            SCGFKSYWYFK = 0
+            重返ICU48h = 0
         End If
         ' An empty box is stored as "0", and any other text is stored exactly as typed.
         If TextBox6.Text = "" Then
-            YZFQQ = 0
+            药物数 = 0
         Else
-            YZFQQ = TextBox6.Text
+            药物数 = TextBox6.Text
         End If
         If TextBox7.Text = "" Then
-            YZFQS = 0
+            DDDs = 0
         Else
-            YZFQS = TextBox7.Text
+            DDDs = TextBox7.Text
         End If
         If TextBox9.Text = "" Then
-            YZFQQ48 = 0
+            AUD = 0
         Else
-            YZFQQ48 = TextBox9.Text
+            AUD = TextBox9.Text
         End If
         ' Unlike the flags above, an unticked ygN box gives an empty string, not "0". A ticked one
         ' gives the shared label yg's text rather than its own caption. The nyN boxes below work
         ' the same way with label ny.
-        Dim YGSW1 As String
+        Dim 院感1 As String
         If yg1.Checked = True Then
-            YGSW1 = yg.Text
+            院感1 = yg.Text
         Else
-            YGSW1 = ""
+            院感1 = ""
         End If
-        Dim YGSW2 As String
+        Dim 院感2 As String
         If yg2.Checked = True Then
-            YGSW2 = yg.Text
+            院感2 = yg.Text
         Else
-            YGSW2 = ""
+            院感2 = ""
         End If
-        Dim YGSW3 As String
+        Dim 院感3 As String
         If yg3.Checked = True Then
-            YGSW3 = yg.Text
+            院感3 = yg.Text
         Else
-            YGSW3 = ""
+            院感3 = ""
         End If
-        Dim YGSW4 As String
+        Dim 院感4 As String
         If yg4.Checked = True Then
-            YGSW4 = yg.Text
+            院感4 = yg.Text
         Else
-            YGSW4 = ""
+            院感4 = ""
         End If
-        Dim YGSW5 As String
+        Dim 院感5 As String
         If yg5.Checked = True Then
-            YGSW5 = yg.Text
+            院感5 = yg.Text
         Else
-            YGSW5 = ""
+            院感5 = ""
         End If
-        Dim YGSW6 As String
+        Dim 院感6 As String
         If yg6.Checked = True Then
-            YGSW6 = yg.Text
+            院感6 = yg.Text
         Else
-            YGSW6 = ""
+            院感6 = ""
         End If
-        Dim NYSW1 As String
+        Dim 耐药1 As String
         If ny1.Checked = True Then
-            NYSW1 = ny.Text
+            耐药1 = ny.Text
         Else
-            NYSW1 = ""
+            耐药1 = ""
         End If
-        Dim NYSW2 As String
+        Dim 耐药2 As String
         If ny2.Checked = True Then
-            NYSW2 = ny.Text
+            耐药2 = ny.Text
         Else
-            NYSW2 = ""
+            耐药2 = ""
         End If
-        Dim NYSW3 As String
+        Dim 耐药3 As String
         If ny3.Checked = True Then
-            NYSW3 = ny.Text
+            耐药3 = ny.Text
         Else
-            NYSW3 = ""
+            耐药3 = ""
         End If
-        Dim NYSW4 As String
+        Dim 耐药4 As String
         If ny4.Checked = True Then
-            NYSW4 = ny.Text
+            耐药4 = ny.Text
         Else
-            NYSW4 = ""
+            耐药4 = ""
         End If
-        Dim NYSW5 As String
+        Dim 耐药5 As String
         If ny5.Checked = True Then
-            NYSW5 = ny.Text
+            耐药5 = ny.Text
         Else
-            NYSW5 = ""
+            耐药5 = ""
         End If
-        Dim NYSW6 As String
+        Dim 耐药6 As String
         If ny6.Checked = True Then
-            NYSW6 = ny.Text
+            耐药6 = ny.Text
         Else
-            NYSW6 = ""
+            耐药6 = ""
         End If
         Dim countsql As String
         ' str, not TextBox2, is the admission number checked here and later stored as 住院号.
@@ -401,23 +402,23 @@ Partial Public Class 数据录入
                 "诊断1,诊断2,诊断3,诊断4,诊断5,诊断6,诊断7,诊断8,诊断9,诊断10,诊断11,诊断12) VALUES(" &
                 "'" & SqlText(TextBox1.Text) & "','" & SqlText(str) & "','" & SqlText(ComboBox1.Text) & "','" & SqlText(TextBox3.Text) & "','" & SqlText(ChTB.Text) & "','" & SqlText(ComboBox2.Text) & "'," & vbCrLf &
                 "'" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "','" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "','" & SqlText(TextBox80.Text) & "','" & SqlText(ComboBox3.Text) & "','" & SqlText(ComboBox4.Text) & "'," & vbCrLf &
-                 "'" & SqlText(TextBox4.Text) & "','" & SqlText(TextBox5.Text) & "','" & SqlText(TextBox8.Text) & "','" & SqlText(ComboBox5.Text) & "','" & SqlText(SFHBZ) & "','" & SqlText(SFSDHXN) & "','" & SqlText(JBXKM) & "','" & SqlText(YJSWZLH) &
-                  "','" & SqlText(HXSYDFHQP) & "','" & SqlText(SCGFKSYWYFK) & "'," & vbCrLf &
-                   "'" & SqlText(FC) & "','" & SqlText(YZFQQ) & "','" & SqlText(YZFQS) & "','" & SqlText(YZFQQ48) & "'," & vbCrLf &
+                 "'" & SqlText(TextBox4.Text) & "','" & SqlText(TextBox5.Text) & "','" & SqlText(TextBox8.Text) & "','" & SqlText(ComboBox5.Text) & "','" & SqlText(人工气道) & "','" & SqlText(拔管) & "','" & SqlText(非计划拔管) & "','" & SqlText(再插管48h) &
+                  "','" & SqlText(非计划转入ICU) & "','" & SqlText(重返ICU48h) & "'," & vbCrLf &
+                   "'" & SqlText(抗菌药物) & "','" & SqlText(药物数) & "','" & SqlText(DDDs) & "','" & SqlText(AUD) & "'," & vbCrLf &
                     "'" & SqlText(yw1.Text) & "','" & SqlText(yw1a.Text) & "','" & SqlText(yw1b.Text) & "','" & SqlText(yw1c.Text) & "','" & SqlText(yw2.Text) & "','" & SqlText(yw2a.Text) & "','" & SqlText(yw2b.Text) & "','" & SqlText(yw2c.Text) & "'," & vbCrLf &
                   "'" & SqlText(yw3.Text) & "','" & SqlText(yw3a.Text) & "','" & SqlText(yw3b.Text) & "','" & SqlText(yw3c.Text) & "','" & SqlText(yw4.Text) & "','" & SqlText(yw4a.Text) & "','" & SqlText(yw4b.Text) & "','" & SqlText(yw4c.Text) & "'," & vbCrLf &
                   "'" & SqlText(yw5.Text) & "','" & SqlText(yw5a.Text) & "','" & SqlText(yw5b.Text) & "','" & SqlText(yw5c.Text) & "','" & SqlText(yw6.Text) & "','" & SqlText(yw6a.Text) & "','" & SqlText(yw6b.Text) & "','" & SqlText(yw6c.Text) & "'," & vbCrLf &
                   "'" & SqlText(yw7.Text) & "','" & SqlText(yw7a.Text) & "','" & SqlText(yw7b.Text) & "','" & SqlText(yw7c.Text) & "','" & SqlText(yw8.Text) & "','" & SqlText(yw8a.Text) & "','" & SqlText(yw8b.Text) & "','" & SqlText(yw8c.Text) & "'," & vbCrLf &
                   "'" & SqlText(yw9.Text) & "','" & SqlText(yw9a.Text) & "','" & SqlText(yw9b.Text) & "','" & SqlText(yw9c.Text) & "','" & SqlText(yw10.Text) & "','" & SqlText(yw10a.Text) & "','" & SqlText(yw10b.Text) & "','" & SqlText(yw10c.Text) & "'," & vbCrLf &
                   "'" & SqlText(yw11.Text) & "','" & SqlText(yw11a.Text) & "','" & SqlText(yw11b.Text) & "','" & SqlText(yw11c.Text) & "','" & SqlText(yw12.Text) & "','" & SqlText(yw12a.Text) & "','" & SqlText(yw12b.Text) & "','" & SqlText(yw12c.Text) & "'," & vbCrLf &
-                  "'" & SqlText(XK) & "','" & SqlText(XC) & "','" & SqlText(GF) & "','" & SqlText(NS) & "','" & SqlText(WQ) & "','" & SqlText(CRBSI) & "','" & SqlText(CAUTI) & "','" & GRXK & "'," & vbCrLf &
-                   "'" & SqlText(grzd1.Text) & "','" & SqlText(NYSW1) & "','" & SqlText(YGSW1) & "','" & SqlText(wsw1a.Text) & "','" & SqlText(wsw1b.Text) & "','" & SqlText(wsw1c.Text) & "','" & SqlText(wsw1d.Text) & "','" & SqlText(wsw1e.Text) & "'," & vbCrLf &
-                   "'" & SqlText(grzd2.Text) & "','" & SqlText(NYSW2) & "','" & SqlText(YGSW2) & "','" & SqlText(wsw2a.Text) & "','" & SqlText(wsw2b.Text) & "','" & SqlText(wsw2c.Text) & "','" & SqlText(wsw2d.Text) & "','" & SqlText(wsw2e.Text) & "'," & vbCrLf &
-                  "'" & SqlText(grzd3.Text) & "','" & SqlText(NYSW3) & "','" & SqlText(YGSW3) & "','" & SqlText(wsw3a.Text) & "','" & SqlText(wsw3b.Text) & "','" & SqlText(wsw3c.Text) & "','" & SqlText(wsw3d.Text) & "','" & SqlText(wsw3e.Text) & "'," & vbCrLf &
-                  "'" & SqlText(grzd4.Text) & "','" & SqlText(NYSW4) & "','" & SqlText(YGSW4) & "','" & SqlText(wsw4a.Text) & "','" & SqlText(wsw4b.Text) & "','" & SqlText(wsw4c.Text) & "','" & SqlText(wsw4d.Text) & "','" & SqlText(wsw4e.Text) & "'," & vbCrLf &
-                  "'" & SqlText(grzd5.Text) & "','" & SqlText(NYSW5) & "','" & SqlText(YGSW5) & "','" & SqlText(wsw5a.Text) & "','" & SqlText(wsw5b.Text) & "','" & SqlText(wsw5c.Text) & "','" & SqlText(wsw5d.Text) & "','" & SqlText(wsw5e.Text) & "'," & vbCrLf &
-                  "'" & SqlText(grzd6.Text) & "','" & SqlText(NYSW6) & "','" & SqlText(YGSW6) & "','" & SqlText(wsw6a.Text) & "','" & SqlText(wsw6b.Text) & "','" & SqlText(wsw6c.Text) & "','" & SqlText(wsw6d.Text) & "','" & SqlText(wsw6e.Text) & "'," & vbCrLf &
-                   "'" & B3H & "','" & BD1 & "','" & BD2 & "','" & BD3 & "','" & BD4 & "','" & B6H & "','" & BD5 & "','" & BD6 & "','" & BD7 & "'," & vbCrLf &
+                  "'" & SqlText(病原送检) & "','" & SqlText(是否感染) & "','" & SqlText(院感) & "','" & SqlText(耐药) & "','" & SqlText(VAP) & "','" & SqlText(CRBSI) & "','" & SqlText(CAUTI) & "','" & 休克 & "'," & vbCrLf &
+                   "'" & SqlText(grzd1.Text) & "','" & SqlText(耐药1) & "','" & SqlText(院感1) & "','" & SqlText(wsw1a.Text) & "','" & SqlText(wsw1b.Text) & "','" & SqlText(wsw1c.Text) & "','" & SqlText(wsw1d.Text) & "','" & SqlText(wsw1e.Text) & "'," & vbCrLf &
+                   "'" & SqlText(grzd2.Text) & "','" & SqlText(耐药2) & "','" & SqlText(院感2) & "','" & SqlText(wsw2a.Text) & "','" & SqlText(wsw2b.Text) & "','" & SqlText(wsw2c.Text) & "','" & SqlText(wsw2d.Text) & "','" & SqlText(wsw2e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd3.Text) & "','" & SqlText(耐药3) & "','" & SqlText(院感3) & "','" & SqlText(wsw3a.Text) & "','" & SqlText(wsw3b.Text) & "','" & SqlText(wsw3c.Text) & "','" & SqlText(wsw3d.Text) & "','" & SqlText(wsw3e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd4.Text) & "','" & SqlText(耐药4) & "','" & SqlText(院感4) & "','" & SqlText(wsw4a.Text) & "','" & SqlText(wsw4b.Text) & "','" & SqlText(wsw4c.Text) & "','" & SqlText(wsw4d.Text) & "','" & SqlText(wsw4e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd5.Text) & "','" & SqlText(耐药5) & "','" & SqlText(院感5) & "','" & SqlText(wsw5a.Text) & "','" & SqlText(wsw5b.Text) & "','" & SqlText(wsw5c.Text) & "','" & SqlText(wsw5d.Text) & "','" & SqlText(wsw5e.Text) & "'," & vbCrLf &
+                  "'" & SqlText(grzd6.Text) & "','" & SqlText(耐药6) & "','" & SqlText(院感6) & "','" & SqlText(wsw6a.Text) & "','" & SqlText(wsw6b.Text) & "','" & SqlText(wsw6c.Text) & "','" & SqlText(wsw6d.Text) & "','" & SqlText(wsw6e.Text) & "'," & vbCrLf &
+                   "'" & Bundle3H & "','" & Bundle3H1 & "','" & Bundle3H2 & "','" & Bundle3H3 & "','" & Bundle3H4 & "','" & Bundle6H & "','" & Bundle6H1 & "','" & Bundle6H2 & "','" & Bundle6H3 & "'," & vbCrLf &
                    "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & vbCrLf &
                    "'" & SqlText(zd9.Text) & "','" & SqlText(zd10.Text) & "','" & SqlText(zd11.Text) & "','" & SqlText(zd12.Text) & "')"
             ' Only a record that the insert stored is reported saved and returns True.

@@ -8,72 +8,70 @@ Partial Public Class 数据录入
     ''' the 查询 grid, clicks its sxButton and closes this form.
     ''' </summary>
     Private Sub gx()
-        Dim dbstr, zzzd, zk, Kjwsw, zzhm, rgqd, bg, fjhpg, fzjzrICU, zcru48H, Q, W, E, Bundle3H1, Bundle3H2, Bundle3H3, Bundle3H4, Bundle6H1, Bundle6H2, Bundle6H3 As String
-        Dim lcsj, y1, y2, y3, y4, y5 As String
-        Dim zf, zfds, ydJHW, f1, f2, f3, f4, f5, f6 As String
-        Dim g1, g2, g3, g4, g5, g6 As String
+        Dim dbstr, zzzd, 抗菌药物, 病原送检, 是否感染, 院感, 耐药, VAP, CRBSI, CAUTI, 休克, Bundle3H, Bundle6H, Bundle3H1, Bundle3H2, Bundle3H3, Bundle3H4, Bundle6H1, Bundle6H2, Bundle6H3 As String
+        Dim 人工气道, 拔管, 非计划拔管, 再插管48h, 非计划转入ICU, 重返ICU48h As String
+        Dim 药物数, DDDs, AUD, 院感1, 院感2, 院感3, 院感4, 院感5, 院感6 As String
+        Dim 耐药1, 耐药2, 耐药3, 耐药4, 耐药5, 耐药6 As String
         ' An unchecked flag stores "0", because the integer 0 is converted to a string. A checked
-        ' flag stores the box's own caption, so renaming a caption changes the stored word. The
-        ' variable names do not follow the columns. The UPDATE maps zk to 抗菌药物, Kjwsw to 病原送检,
-        ' zzhm to 是否感染, rgqd to 院感, bg to 耐药, fjhpg to VAP, fzjzrICU to CRBSI and zcru48H to
-        ' CAUTI.
+        ' flag stores the box's own caption, so renaming a caption changes the stored word. Each
+        ' value is named after the column it is written to; 休克 goes to 感染性休克.
         If CheckBox1.Checked = True Then
-            zk = CheckBox1.Text
+            抗菌药物 = CheckBox1.Text
         Else
-            zk = 0
+            抗菌药物 = 0
         End If
         If CheckBox8.Checked = True Then
-            Kjwsw = CheckBox8.Text
+            病原送检 = CheckBox8.Text
         Else
-            Kjwsw = 0
+            病原送检 = 0
         End If
         If CheckBox2.Checked = True Then
-            zzhm = CheckBox2.Text
+            是否感染 = CheckBox2.Text
         Else
-            zzhm = 0
+            是否感染 = 0
         End If
         If CheckBox3.Checked = True Then
-            rgqd = CheckBox3.Text
+            院感 = CheckBox3.Text
         Else
-            rgqd = 0
+            院感 = 0
         End If
         If CheckBox4.Checked = True Then
-            bg = CheckBox4.Text
+            耐药 = CheckBox4.Text
         Else
-            bg = 0
+            耐药 = 0
         End If
         If CheckBox5.Checked = True Then
-            fjhpg = CheckBox5.Text
+            VAP = CheckBox5.Text
         Else
-            fjhpg = 0
+            VAP = 0
         End If
         If CheckBox6.Checked = True Then
-            fzjzrICU = CheckBox6.Text
+            CRBSI = CheckBox6.Text
         Else
-            fzjzrICU = 0
+            CRBSI = 0
         End If
         If CheckBox7.Checked = True Then
-            zcru48H = CheckBox7.Text
+            CAUTI = CheckBox7.Text
         Else
-            zcru48H = 0
+            CAUTI = 0
         End If
 
         ' These flags store the fixed word 是 instead of a caption, so renaming the boxes does not
-        ' change what is saved. Q goes to 感染性休克, W to 3hBundle and E to 6hBundle.
+        ' change what is saved.
         If CheckBox10.Checked = True Then
-            Q = "是"
+            休克 = "是"
         Else
-            Q = 0
+            休克 = 0
         End If
         If CheckBox11.Checked = True Then
-            W = "是"
+            Bundle3H = "是"
         Else
-            W = 0
+            Bundle3H = 0
         End If
         If CheckBox12.Checked = True Then
-            E = "是"
+            Bundle6H = "是"
         Else
-            E = 0
+            Bundle6H = 0
         End If
         ' bundle1 to bundle4 fill the four 3-hour steps and bundle5 to bundle7 fill the three
         ' 6-hour steps. They follow the column order of the second UPDATE.
@@ -112,122 +110,118 @@ Partial Public Class 数据录入
         Else
             Bundle6H3 = 0
         End If
-        ' lcsj maps to 人工气道. y1 to y5 map to 拔管, 非计划拔管, 48h再插管, 非计划转入ICU and 48h重返ICU, in that
-        ' order.
         If CheckBox20.Checked = True Then
-            lcsj = CheckBox20.Text
+            人工气道 = CheckBox20.Text
         Else
-            lcsj = 0
+            人工气道 = 0
         End If
         If CheckBox21.Checked = True Then
-            y1 = CheckBox21.Text
+            拔管 = CheckBox21.Text
         Else
-            y1 = 0
+            拔管 = 0
         End If
         If CheckBox22.Checked = True Then
-            y2 = CheckBox22.Text
+            非计划拔管 = CheckBox22.Text
         Else
-            y2 = 0
+            非计划拔管 = 0
         End If
         If CheckBox23.Checked = True Then
-            y3 = CheckBox23.Text
+            再插管48h = CheckBox23.Text
         Else
-            y3 = 0
+            再插管48h = 0
         End If
         If CheckBox30.Checked = True Then
-            y4 = CheckBox30.Text
+            非计划转入ICU = CheckBox30.Text
         Else
-            y4 = 0
+            非计划转入ICU = 0
         End If
         If CheckBox31.Checked = True Then
-            y5 = CheckBox31.Text
+            重返ICU48h = CheckBox31.Text
         Else
-            y5 = 0
+            重返ICU48h = 0
         End If
         ' An empty count box is saved as "0", so a blank value and a true zero look the same in
-        ' the table. For example, an empty TextBox7 writes DDDs ='0'. zf goes to 药物数, zfds to DDDs
-        ' and ydJHW to AUD.
+        ' the table. For example, an empty TextBox7 writes DDDs ='0'.
         If TextBox6.Text = "" Then
-            zf = 0
+            药物数 = 0
         Else
-            zf = TextBox6.Text
+            药物数 = TextBox6.Text
         End If
         If TextBox7.Text = "" Then
-            zfds = 0
+            DDDs = 0
         Else
-            zfds = TextBox7.Text
+            DDDs = TextBox7.Text
         End If
         If TextBox9.Text = "" Then
-            ydJHW = 0
+            AUD = 0
         Else
-            ydJHW = TextBox9.Text
+            AUD = TextBox9.Text
         End If
 
         ' Unlike the flags above, an unchecked 院感 box stores an empty string, not "0". A checked
-        ' box stores the caption of the yg label, so all six slots share the same word. f1 to f6 go
-        ' to 感染诊断1院感 through 感染诊断6院感.
+        ' box stores the caption of the yg label, so all six slots share the same word.
         If yg1.Checked = True Then
-            f1 = yg.Text
+            院感1 = yg.Text
         Else
-            f1 = ""
+            院感1 = ""
         End If
         If yg2.Checked = True Then
-            f2 = yg.Text
+            院感2 = yg.Text
         Else
-            f2 = ""
+            院感2 = ""
         End If
         If yg3.Checked = True Then
-            f3 = yg.Text
+            院感3 = yg.Text
         Else
-            f3 = ""
+            院感3 = ""
         End If
         If yg4.Checked = True Then
-            f4 = yg.Text
+            院感4 = yg.Text
         Else
-            f4 = ""
+            院感4 = ""
         End If
         If yg5.Checked = True Then
-            f5 = yg.Text
+            院感5 = yg.Text
         Else
-            f5 = ""
+            院感5 = ""
         End If
         If yg6.Checked = True Then
-            f6 = yg.Text
+            院感6 = yg.Text
         Else
-            f6 = ""
+            院感6 = ""
         End If
 
         ' The 耐药 boxes follow the same rule. A checked box stores the ny label caption and an
-        ' unchecked one stores an empty string. g1 to g6 go to 感染诊断1耐药 through 感染诊断6耐药.
+        ' unchecked one stores an empty string.
         If ny1.Checked = True Then
-            g1 = ny.Text
+            耐药1 = ny.Text
         Else
-            g1 = ""
+            耐药1 = ""
         End If
         If ny2.Checked = True Then
-            g2 = ny.Text
+            耐药2 = ny.Text
         Else
-            g2 = ""
+            耐药2 = ""
         End If
         If ny3.Checked = True Then
-            g3 = ny.Text
+            耐药3 = ny.Text
         Else
-            g3 = ""
+            耐药3 = ""
         End If
         If ny4.Checked = True Then
-            g4 = ny.Text
+            耐药4 = ny.Text
         Else
-            g4 = ""
+            耐药4 = ""
         End If
         If ny5.Checked = True Then
-            g5 = ny.Text
+            耐药5 = ny.Text
         Else
-            g5 = ""
+            耐药5 = ""
         End If
         If ny6.Checked = True Then
-            g6 = ny.Text
+            耐药6 = ny.Text
         Else
-            g6 = ""
+            耐药6 = ""
         End If
 
         ' Only emptiness is tested on the four fields named in the message. Their content is not
@@ -245,23 +239,23 @@ Partial Public Class 数据录入
                 ' in the table. Both dates are written as text in yyyy-MM-dd form.
                 dbstr = "UPDATE 基本信息 SET 姓名='" + SqlText(TextBox1.Text) + "',住院号='" + SqlText(TextBox2.Text) + "',性别 ='" + SqlText(ComboBox1.Text) + "',年龄 ='" + SqlText(TextBox3.Text) + "',床号 ='" + SqlText(ChTB.Text) + "',医疗组 ='" + SqlText(ComboBox2.Text) + "'," + vbCrLf +
                         "入科日期 ='" + DateTimePicker1.Value.ToString("yyyy-MM-dd") + "',出科日期 ='" + DateTimePicker2.Value.ToString("yyyy-MM-dd") + "',住院天数 ='" + SqlText(TextBox80.Text) + "',入科科室 ='" + SqlText(ComboBox3.Text) + "',出科科室 ='" + SqlText(ComboBox4.Text) + "'," + vbCrLf +
-                        "APACHEII评分 ='" + SqlText(TextBox4.Text) + "',R ='" + SqlText(TextBox5.Text) + "',SOFA ='" + SqlText(TextBox8.Text) + "',DVT ='" + SqlText(ComboBox5.Text) + "',人工气道 ='" + lcsj + "',拔管 ='" + y1 + "',非计划拔管 ='" + y2 + "',48h再插管='" + y3 + "',非计划转入ICU ='" + y4 + "',48h重返ICU='" + y5 + "'," + vbCrLf +
-                        "抗菌药物 ='" + zk + "',药物数 ='" + SqlText(zf) + "',DDDs ='" + SqlText(zfds) + "',AUD ='" + SqlText(ydJHW) + "'," + vbCrLf +
+                        "APACHEII评分 ='" + SqlText(TextBox4.Text) + "',R ='" + SqlText(TextBox5.Text) + "',SOFA ='" + SqlText(TextBox8.Text) + "',DVT ='" + SqlText(ComboBox5.Text) + "',人工气道 ='" + 人工气道 + "',拔管 ='" + 拔管 + "',非计划拔管 ='" + 非计划拔管 + "',48h再插管='" + 再插管48h + "',非计划转入ICU ='" + 非计划转入ICU + "',48h重返ICU='" + 重返ICU48h + "'," + vbCrLf +
+                        "抗菌药物 ='" + 抗菌药物 + "',药物数 ='" + SqlText(药物数) + "',DDDs ='" + SqlText(DDDs) + "',AUD ='" + SqlText(AUD) + "'," + vbCrLf +
                         "药物1名称='" + SqlText(yw1.Text) + "',药物1DDD值='" + SqlText(yw1a.Text) + "',药物1总数量='" + SqlText(yw1b.Text) + "',药物1DDDs='" + SqlText(yw1c.Text) + "',药物2名称='" + SqlText(yw2.Text) + "',药物2DDD值='" + SqlText(yw2a.Text) + "',药物2总数量='" + SqlText(yw2b.Text) + "',药物2DDDs='" + SqlText(yw2c.Text) + "'," + vbCrLf +
                         "药物3名称='" + SqlText(yw3.Text) + "',药物3DDD值='" + SqlText(yw3a.Text) + "',药物3总数量='" + SqlText(yw3b.Text) + "',药物3DDDs='" + SqlText(yw3c.Text) + "',药物4名称='" + SqlText(yw4.Text) + "',药物4DDD值='" + SqlText(yw4a.Text) + "',药物4总数量='" + SqlText(yw4b.Text) + "',药物4DDDs='" + SqlText(yw4c.Text) + "'," + vbCrLf +
                         "药物5名称='" + SqlText(yw5.Text) + "',药物5DDD值='" + SqlText(yw5a.Text) + "',药物5总数量='" + SqlText(yw5b.Text) + "',药物5DDDs='" + SqlText(yw5c.Text) + "',药物6名称='" + SqlText(yw6.Text) + "',药物6DDD值='" + SqlText(yw6a.Text) + "',药物6总数量='" + SqlText(yw6b.Text) + "',药物6DDDs='" + SqlText(yw6c.Text) + "'," + vbCrLf +
                         "药物7名称='" + SqlText(yw7.Text) + "',药物7DDD值='" + SqlText(yw7a.Text) + "',药物7总数量='" + SqlText(yw7b.Text) + "',药物7DDDs='" + SqlText(yw7c.Text) + "',药物8名称='" + SqlText(yw8.Text) + "',药物8DDD值='" + SqlText(yw8a.Text) + "',药物8总数量='" + SqlText(yw8b.Text) + "',药物8DDDs='" + SqlText(yw8c.Text) + "'," + vbCrLf +
                         "药物9名称='" + SqlText(yw9.Text) + "',药物9DDD值='" + SqlText(yw9a.Text) + "',药物9总数量='" + SqlText(yw9b.Text) + "',药物9DDDs='" + SqlText(yw9c.Text) + "',药物10名称='" + SqlText(yw10.Text) + "',药物10DDD值='" + SqlText(yw10a.Text) + "',药物10总数量='" + SqlText(yw10b.Text) + "',药物10DDDs='" + SqlText(yw10c.Text) + "'," + vbCrLf +
                         "药物11名称='" + SqlText(yw11.Text) + "',药物11DDD值='" + SqlText(yw11a.Text) + "',药物11总数量='" + SqlText(yw11b.Text) + "',药物11DDDs='" + SqlText(yw11c.Text) + "',药物12名称='" + SqlText(yw12.Text) + "',药物12DDD值='" + SqlText(yw12a.Text) + "',药物12总数量='" + SqlText(yw12b.Text) + "',药物12DDDs='" + SqlText(yw12c.Text) + "'," + vbCrLf +
-                        "病原送检 ='" + Kjwsw + "',是否感染 ='" + zzhm + "',院感 ='" + rgqd + "',耐药 ='" + bg + "',VAP ='" + fjhpg + "',CRBSI ='" + fzjzrICU + "',CAUTI ='" + zcru48H + "',感染性休克 ='" + Q + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
+                        "病原送检 ='" + 病原送检 + "',是否感染 ='" + 是否感染 + "',院感 ='" + 院感 + "',耐药 ='" + 耐药 + "',VAP ='" + VAP + "',CRBSI ='" + CRBSI + "',CAUTI ='" + CAUTI + "',感染性休克 ='" + 休克 + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
 
-                zzzd = "UPDATE 基本信息 SET 感染诊断1名称='" + SqlText(grzd1.Text) + "',感染诊断1耐药='" + g1 + "',感染诊断1院感='" + f1 + "',感染诊断1微生物1='" + SqlText(wsw1a.Text) + "',感染诊断1微生物2='" + SqlText(wsw1b.Text) + "',感染诊断1微生物3='" + SqlText(wsw1c.Text) + "',感染诊断1微生物4='" + SqlText(wsw1d.Text) + "',感染诊断1微生物5='" + SqlText(wsw1e.Text) + "'," + vbCrLf +
-                "感染诊断2名称='" + SqlText(grzd2.Text) + "',感染诊断2耐药='" + g2 + "',感染诊断2院感='" + f2 + "',感染诊断2微生物1='" + SqlText(wsw2a.Text) + "',感染诊断2微生物2='" + SqlText(wsw2b.Text) + "',感染诊断2微生物3='" + SqlText(wsw2c.Text) + "',感染诊断2微生物4='" + SqlText(wsw2d.Text) + "',感染诊断2微生物5='" + SqlText(wsw2e.Text) + "'," + vbCrLf +
-                "感染诊断3名称='" + SqlText(grzd3.Text) + "',感染诊断3耐药='" + g3 + "',感染诊断3院感='" + f3 + "',感染诊断3微生物1='" + SqlText(wsw3a.Text) + "',感染诊断3微生物2='" + SqlText(wsw3b.Text) + "',感染诊断3微生物3='" + SqlText(wsw3c.Text) + "',感染诊断3微生物4='" + SqlText(wsw3d.Text) + "',感染诊断3微生物5='" + SqlText(wsw3e.Text) + "'," + vbCrLf +
-                "感染诊断4名称='" + SqlText(grzd4.Text) + "',感染诊断4耐药='" + g4 + "',感染诊断4院感='" + f4 + "',感染诊断4微生物1='" + SqlText(wsw4a.Text) + "',感染诊断4微生物2='" + SqlText(wsw4b.Text) + "',感染诊断4微生物3='" + SqlText(wsw4c.Text) + "',感染诊断4微生物4='" + SqlText(wsw4d.Text) + "',感染诊断4微生物5='" + SqlText(wsw4e.Text) + "'," + vbCrLf +
-                "感染诊断5名称='" + SqlText(grzd5.Text) + "',感染诊断5耐药='" + g5 + "',感染诊断5院感='" + f5 + "',感染诊断5微生物1='" + SqlText(wsw5a.Text) + "',感染诊断5微生物2='" + SqlText(wsw5b.Text) + "',感染诊断5微生物3='" + SqlText(wsw5c.Text) + "',感染诊断5微生物4='" + SqlText(wsw5d.Text) + "',感染诊断5微生物5='" + SqlText(wsw5e.Text) + "'," + vbCrLf +
-                "感染诊断6名称='" + SqlText(grzd6.Text) + "',感染诊断6耐药='" + g6 + "',感染诊断6院感='" + f6 + "',感染诊断6微生物1='" + SqlText(wsw6a.Text) + "',感染诊断6微生物2='" + SqlText(wsw6b.Text) + "',感染诊断6微生物3='" + SqlText(wsw6c.Text) + "',感染诊断6微生物4='" + SqlText(wsw6d.Text) + "',感染诊断6微生物5='" + SqlText(wsw6e.Text) + "'," + vbCrLf +
-                "3hBundle='" + W + "',测定乳酸浓度 ='" + Bundle3H1 + "',应用抗菌药物前留取血培养 ='" + Bundle3H2 + "',给予广谱抗菌药物 ='" + Bundle3H3 + "',给予晶体液进行复苏 ='" + Bundle3H4 + "',6hBundle='" + E + "',重复测量乳酸水平 ='" + Bundle6H1 + "',给予升压药物进行复苏 ='" + Bundle6H2 + "',测量CVP和ScvO2='" + Bundle6H3 + "'," + vbCrLf +
+                zzzd = "UPDATE 基本信息 SET 感染诊断1名称='" + SqlText(grzd1.Text) + "',感染诊断1耐药='" + 耐药1 + "',感染诊断1院感='" + 院感1 + "',感染诊断1微生物1='" + SqlText(wsw1a.Text) + "',感染诊断1微生物2='" + SqlText(wsw1b.Text) + "',感染诊断1微生物3='" + SqlText(wsw1c.Text) + "',感染诊断1微生物4='" + SqlText(wsw1d.Text) + "',感染诊断1微生物5='" + SqlText(wsw1e.Text) + "'," + vbCrLf +
+                "感染诊断2名称='" + SqlText(grzd2.Text) + "',感染诊断2耐药='" + 耐药2 + "',感染诊断2院感='" + 院感2 + "',感染诊断2微生物1='" + SqlText(wsw2a.Text) + "',感染诊断2微生物2='" + SqlText(wsw2b.Text) + "',感染诊断2微生物3='" + SqlText(wsw2c.Text) + "',感染诊断2微生物4='" + SqlText(wsw2d.Text) + "',感染诊断2微生物5='" + SqlText(wsw2e.Text) + "'," + vbCrLf +
+                "感染诊断3名称='" + SqlText(grzd3.Text) + "',感染诊断3耐药='" + 耐药3 + "',感染诊断3院感='" + 院感3 + "',感染诊断3微生物1='" + SqlText(wsw3a.Text) + "',感染诊断3微生物2='" + SqlText(wsw3b.Text) + "',感染诊断3微生物3='" + SqlText(wsw3c.Text) + "',感染诊断3微生物4='" + SqlText(wsw3d.Text) + "',感染诊断3微生物5='" + SqlText(wsw3e.Text) + "'," + vbCrLf +
+                "感染诊断4名称='" + SqlText(grzd4.Text) + "',感染诊断4耐药='" + 耐药4 + "',感染诊断4院感='" + 院感4 + "',感染诊断4微生物1='" + SqlText(wsw4a.Text) + "',感染诊断4微生物2='" + SqlText(wsw4b.Text) + "',感染诊断4微生物3='" + SqlText(wsw4c.Text) + "',感染诊断4微生物4='" + SqlText(wsw4d.Text) + "',感染诊断4微生物5='" + SqlText(wsw4e.Text) + "'," + vbCrLf +
+                "感染诊断5名称='" + SqlText(grzd5.Text) + "',感染诊断5耐药='" + 耐药5 + "',感染诊断5院感='" + 院感5 + "',感染诊断5微生物1='" + SqlText(wsw5a.Text) + "',感染诊断5微生物2='" + SqlText(wsw5b.Text) + "',感染诊断5微生物3='" + SqlText(wsw5c.Text) + "',感染诊断5微生物4='" + SqlText(wsw5d.Text) + "',感染诊断5微生物5='" + SqlText(wsw5e.Text) + "'," + vbCrLf +
+                "感染诊断6名称='" + SqlText(grzd6.Text) + "',感染诊断6耐药='" + 耐药6 + "',感染诊断6院感='" + 院感6 + "',感染诊断6微生物1='" + SqlText(wsw6a.Text) + "',感染诊断6微生物2='" + SqlText(wsw6b.Text) + "',感染诊断6微生物3='" + SqlText(wsw6c.Text) + "',感染诊断6微生物4='" + SqlText(wsw6d.Text) + "',感染诊断6微生物5='" + SqlText(wsw6e.Text) + "'," + vbCrLf +
+                "3hBundle='" + Bundle3H + "',测定乳酸浓度 ='" + Bundle3H1 + "',应用抗菌药物前留取血培养 ='" + Bundle3H2 + "',给予广谱抗菌药物 ='" + Bundle3H3 + "',给予晶体液进行复苏 ='" + Bundle3H4 + "',6hBundle='" + Bundle6H + "',重复测量乳酸水平 ='" + Bundle6H1 + "',给予升压药物进行复苏 ='" + Bundle6H2 + "',测量CVP和ScvO2='" + Bundle6H3 + "'," + vbCrLf +
                 "诊断1='" + SqlText(zd1.Text) + "',诊断2='" + SqlText(zd2.Text) + "',诊断3='" + SqlText(zd3.Text) + "',诊断4='" + SqlText(zd4.Text) + "',诊断5='" + SqlText(zd5.Text) + "',诊断6='" + SqlText(zd6.Text) + "'," + vbCrLf +
                 "诊断7='" + SqlText(zd7.Text) + "',诊断8='" + SqlText(zd8.Text) + "',诊断9='" + SqlText(zd9.Text) + "',诊断10='" + SqlText(zd10.Text) + "',诊断11='" + SqlText(zd11.Text) + "',诊断12='" + SqlText(zd12.Text) + "' WHERE 住院号='" + SqlText(TextBox10.Text) + "'"
 
