@@ -117,54 +117,54 @@ Partial Public Class 查询
         sum2()
     End Sub
     Private Sub pj()
-        Dim sum As Double = 0
-        Dim sum2 As Double = 0
-        Dim sum3 As Double = 0
-        Dim sum4 As Double = 0
-        Dim sum5 As Double = 0
+        Dim agetotal As Double = 0
+        Dim apachetotal As Double = 0
+        Dim rtotal As Double = 0
+        Dim audtotal As Double = 0
+        Dim staytotal As Double = 0
         ''循环判断datagridview行数
         Dim i As Integer = 0
         Do While i <= jbxxDGV.Rows.Count - 1
             ' Cells are read by position (4, 12, 13, 25, 9), so these averages depend on the
             ' column order of 基本信息 returned by "Select *". An empty field, a database null
             ' included, counts as 0.
-            sum = sum + Val(jbxxDGV.Rows(i).Cells(4).Value.ToString)
-            sum2 = sum2 + Val(jbxxDGV.Rows(i).Cells(12).Value.ToString)
-            sum3 = sum3 + Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
-            sum4 = sum4 + Val(jbxxDGV.Rows(i).Cells(25).Value.ToString)
+            agetotal = agetotal + Val(jbxxDGV.Rows(i).Cells(4).Value.ToString)
+            apachetotal = apachetotal + Val(jbxxDGV.Rows(i).Cells(12).Value.ToString)
+            rtotal = rtotal + Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
+            audtotal = audtotal + Val(jbxxDGV.Rows(i).Cells(25).Value.ToString)
 
-            sum5 = sum5 + Val(jbxxDGV.Rows(i).Cells(9).Value.ToString)
+            staytotal = staytotal + Val(jbxxDGV.Rows(i).Cells(9).Value.ToString)
             i = i + 1
         Loop
         ' A zero total writes "0" directly, because "#.##" would format zero as an empty string.
         ' It also skips the division when TextBox5 holds 0.
-        If sum = 0 Then
+        If agetotal = 0 Then
             TextBox1.Text = 0
         Else
             ' The divisor is the visible row count written to TextBox5 at load, not the live grid
             ' count, so it must be refreshed whenever the grid is reloaded. With 45 days over 10
             ' rows this shows "4.5"; "#.##" drops a leading zero, so 0.5 shows as ".5".
-            TextBox1.Text = Format(sum / CDbl(TextBox5.Text), "#.##")
+            TextBox1.Text = Format(agetotal / CDbl(TextBox5.Text), "#.##")
         End If
-        If sum2 = 0 Then
+        If apachetotal = 0 Then
             TextBox6.Text = 0
         Else
-            TextBox6.Text = Format(sum2 / CDbl(TextBox5.Text), "#.##")
+            TextBox6.Text = Format(apachetotal / CDbl(TextBox5.Text), "#.##")
         End If
-        If sum3 = 0 Then
+        If rtotal = 0 Then
             TextBox7.Text = 0
         Else
-            TextBox7.Text = Format(sum3 / CDbl(TextBox5.Text), "#.##")
+            TextBox7.Text = Format(rtotal / CDbl(TextBox5.Text), "#.##")
         End If
-        If sum4 = 0 Then
+        If audtotal = 0 Then
             TextBox13.Text = 0
         Else
-            TextBox13.Text = Format(sum4 / CDbl(TextBox5.Text), "#.##")
+            TextBox13.Text = Format(audtotal / CDbl(TextBox5.Text), "#.##")
         End If
-        If sum5 = 0 Then
+        If staytotal = 0 Then
             TextBox37.Text = 0
         Else
-            TextBox37.Text = Format(sum5 / CDbl(TextBox5.Text), "#.##")
+            TextBox37.Text = Format(staytotal / CDbl(TextBox5.Text), "#.##")
         End If
 
     End Sub

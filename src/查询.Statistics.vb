@@ -13,21 +13,21 @@ Partial Public Class 查询
     ''' conversions under Option Strict Off.
     ''' </summary>
     Private Sub sum() '计算统计
-        Dim sextotal As Double = 0 '总男性量
-        Dim outhosp As Double = 0 '出院总人数
-        Dim outhospmd As Double = 0
-        Dim outhospmd2 As Double = 0
-        Dim toicutotal As Double = 0
-        Dim nomd As Double = 0 '病原送检量
-        Dim nw48rzkm As Double = 0
-        Dim ventilatortmd As Double = 0 '算总上机量
-        Dim rqf As Double = 0 '拔管
-        Dim rqflg As Double = 0 '非计划拔管
-        Dim rqfzr4d As Double = 0 '非计划转入
-        Dim rqf48chicu As Double = 0 '48h重返
-        Dim rqf24rqrc As Double = 0 '48h再插管
-        Dim pss As Double = 0
-        Dim rqf48rqrc As Double = 0
+        Dim maletotal As Double = 0 '总男性量
+        Dim deathabandontotal As Double = 0 '死亡+放弃
+        Dim deathtotal As Double = 0
+        Dim abandontotal As Double = 0
+        Dim antibiotictotal As Double = 0
+        Dim culturetotal As Double = 0 '病原送检量
+        Dim dvttotal As Double = 0
+        Dim ventilatedtotal As Double = 0 '算总上机量
+        Dim extubationtotal As Double = 0 '拔管
+        Dim unplannedextubationtotal As Double = 0 '非计划拔管
+        Dim unplannedadmissiontotal As Double = 0 '非计划转入
+        Dim return48htotal As Double = 0 '48h重返
+        Dim reintubation48htotal As Double = 0 '48h再插管
+        Dim notdischargedtotal As Double = 0
+        Dim stay30total As Double = 0
 
         Dim pf15atotal As Double = 0 '15分以上人数
         Dim pf010total As Double = 0
@@ -35,9 +35,9 @@ Partial Public Class 查询
         Dim pf1520atotal As Double = 0
         Dim pf2025atotal As Double = 0
         Dim pf25atotal As Double = 0
-        Dim grhkmd1 As Double = 0
-        Dim grhkmd2 As Double = 0
-        Dim grhkmd3 As Double = 0
+        Dim infectiontotal As Double = 0
+        Dim haitotal As Double = 0
+        Dim resistancetotal As Double = 0
         Dim grbw1 As Double = 0
         Dim grbw2 As Double = 0
         Dim grbw3 As Double = 0
@@ -52,7 +52,7 @@ Partial Public Class 查询
         ' Locals declared without an initializer start at 0 in VB, the same as the ones set
         ' explicitly.
         Dim zbj1total, zbj2total, zbj3total, zbj4total, zbj5total, zbj6total, zbj7total, zbj8total, zbj9total, zbj10total As Double
-        Dim grtotal As Double = 0 'GR总
+        Dim shocktotal As Double = 0 '感染性休克
         Dim Bundle1a As Double = 0
         Dim Bundle6a As Double = 0
         Dim Bundle2a As Double = 0
@@ -80,67 +80,67 @@ Partial Public Class 查询
             ' This is an exact string match, so a value with surrounding spaces is not counted as
             ' male.
             If jbxxDGV.Rows(i).Cells(3).Value.ToString = "男" Then
-                sextotal = sextotal + 1
+                maletotal = maletotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(11).Value.ToString = "死亡" Then
-                outhospmd = outhospmd + 1
+                deathtotal = deathtotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(11).Value.ToString = "出院（放弃）" Then
-                outhospmd2 = outhospmd2 + 1
+                abandontotal = abandontotal + 1
             End If
             ' This is recomputed on every row; only the value after the last row is used.
-            outhosp = outhospmd + outhospmd2
+            deathabandontotal = deathtotal + abandontotal
             If jbxxDGV.Rows(i).Cells(22).Value.ToString = "是" Then
-                toicutotal = toicutotal + 1
+                antibiotictotal = antibiotictotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(74).Value.ToString = "病原送检" Then
-                nomd = nomd + 1
+                culturetotal = culturetotal + 1
             End If
             ' With CheckBox2 unchecked, this counts rows whose cell 15 is "无", and the output
             ' later shows the complement. With it checked, it counts rows whose cell 15 equals the
             ' ComboBox5 text, and the output shows that count directly.
             If CheckBox2.Checked = False Then
                 If jbxxDGV.Rows(i).Cells(15).Value.ToString = "无" Then
-                    nw48rzkm = nw48rzkm + 1
+                    dvttotal = dvttotal + 1
                 ElseIf jbxxDGV.Rows(i).Cells(15).Value.ToString = "无" Then
-                    nw48rzkm = 0
+                    dvttotal = 0
                 End If
             ElseIf CheckBox2.Checked = True Then
                 If jbxxDGV.Rows(i).Cells(15).Value.ToString = ComboBox5.Text Then
-                    nw48rzkm = nw48rzkm + 1
+                    dvttotal = dvttotal + 1
                 End If
             End If
             ' Cell 16 "是" marks a ventilated row. This count is the denominator of the extubation
             ' rate.
             If jbxxDGV.Rows(i).Cells(16).Value.ToString = "是" Then
-                ventilatortmd = ventilatortmd + 1
+                ventilatedtotal = ventilatedtotal + 1
             End If
 
             If jbxxDGV.Rows(i).Cells(17).Value.ToString = "拔管" Then
-                rqf = rqf + 1
+                extubationtotal = extubationtotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(18).Value.ToString = "非计划拔管" Then
-                rqflg = rqflg + 1
+                unplannedextubationtotal = unplannedextubationtotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(19).Value.ToString = "48h再插管" Then
-                rqf24rqrc = rqf24rqrc + 1
+                reintubation48htotal = reintubation48htotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(20).Value.ToString = "非计划转入ICU" Then
-                rqfzr4d = rqfzr4d + 1
+                unplannedadmissiontotal = unplannedadmissiontotal + 1
             End If
             If jbxxDGV.Rows(i).Cells(21).Value.ToString = "48h重返ICU" Then
-                rqf48chicu = rqf48chicu + 1
+                return48htotal = return48htotal + 1
             End If
             ' Counts rows whose outcome cell 11 is empty; a DBNull cell also reads as "". The
             ' count reaches the 48h-return denominator through TextBox36.
             If jbxxDGV.Rows(i).Cells(11).Value.ToString = "" Then
 
-                pss = pss + 1
+                notdischargedtotal = notdischargedtotal + 1
             End If
             ' Val reads cells 9, 12 and 13 as numbers, so an empty field, a database null included,
             ' counts as 0. A value like "12.5" compares numerically, not as text.
             If Val(jbxxDGV.Rows(i).Cells(9).Value.ToString) >= 30 Then
-                rqf48rqrc = rqf48rqrc + 1
+                stay30total = stay30total + 1
             End If
             ' The 15-and-over band overlaps the three upper bands. A score of 17 counts here and
             ' in the 15–20 band, so pf15atotal equals the sum of the 15–20, 20–25 and 25-and-over
@@ -173,36 +173,36 @@ Partial Public Class 查询
                 pf25ctotal += Val(jbxxDGV.Rows(i).Cells(13).Value.ToString)
             End If
             ' With CheckBox4 checked, the infection, resistance, site and pathogen counts only
-            ' take rows whose cell 81 is "是". Unchecked, every row counts. grtotal below always
+            ' take rows whose cell 81 is "是". Unchecked, every row counts. shocktotal below always
             ' tests cell 81, whatever the box says.
             If CheckBox4.Checked = True Then
                 If jbxxDGV.Rows(i).Cells(75).Value.ToString = "是" And jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
-                    grhkmd1 = grhkmd1 + 1
+                    infectiontotal = infectiontotal + 1
                 End If
                 ' Cell 76 must read exactly "院感" and cell 77 exactly "耐药" to count; other texts
                 ' are ignored.
                 If jbxxDGV.Rows(i).Cells(76).Value.ToString = "院感" And jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
-                    grhkmd2 = grhkmd2 + 1
+                    haitotal = haitotal + 1
                 End If
                 If jbxxDGV.Rows(i).Cells(77).Value.ToString = "耐药" And jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
-                    grhkmd3 = grhkmd3 + 1
+                    resistancetotal = resistancetotal + 1
                 End If
 
             Else
                 If jbxxDGV.Rows(i).Cells(75).Value.ToString = "是" Then
-                    grhkmd1 = grhkmd1 + 1
+                    infectiontotal = infectiontotal + 1
                 End If
                 If jbxxDGV.Rows(i).Cells(76).Value.ToString = "院感" Then
-                    grhkmd2 = grhkmd2 + 1
+                    haitotal = haitotal + 1
                 End If
                 If jbxxDGV.Rows(i).Cells(77).Value.ToString = "耐药" Then
-                    grhkmd3 = grhkmd3 + 1
+                    resistancetotal = resistancetotal + 1
                 End If
             End If
-            ' grtotal counts rows whose cell 81 is "是", regardless of CheckBox4. It becomes
+            ' shocktotal counts rows whose cell 81 is "是", regardless of CheckBox4. It becomes
             ' grxxk0, the shared denominator for the bundle, sex and age rates.
             If jbxxDGV.Rows(i).Cells(81).Value.ToString = "是" Then
-                grtotal = grtotal + 1
+                shocktotal = shocktotal + 1
             End If
 
             ' The sex and age breakdowns only cover rows whose cell 81 is "是", so their rates
@@ -851,26 +851,26 @@ Partial Public Class 查询
             Next
         Next
 
-        TextBox3.Text = sextotal '男
+        TextBox3.Text = maletotal '男
         ' The female figure is derived, not counted: the visible row count minus the male count.
         ' The loop above runs over every row, hidden or not, and any sex value other than "男"
         ' lands in this figure. grfemale below counts only "女".
-        TextBox4.Text = jbxxDGV.Rows.GetRowCount(DataGridViewElementStates.Visible) - sextotal '女
+        TextBox4.Text = jbxxDGV.Rows.GetRowCount(DataGridViewElementStates.Visible) - maletotal '女
         ' Both branches write the same number.
-        If pss = 0 Then
+        If notdischargedtotal = 0 Then
             TextBox36.Text = 0
         Else
-            TextBox36.Text = pss
+            TextBox36.Text = notdischargedtotal
         End If
         ' The zero branches in this section exist so that a zero count shows "0". Format(0,
         ' "#.##") yields an empty string, and a rate of 0.5 yields ".5". Example: 5 of 40 gives
         ' 12.5.
-        If outhosp = 0 Then
-            TextBox8.Text = 0 '出院人数
+        If deathabandontotal = 0 Then
+            TextBox8.Text = 0 '死亡+放弃
             TextBox9.Text = 0
             TextBox10.Text = 0
         Else
-            TextBox8.Text = outhosp
+            TextBox8.Text = deathabandontotal
             ' The division works on text-box contents, which VB converts to Double. A non-numeric
             ' TextBox5 throws InvalidCastException.
             TextBox9.Text = Format(TextBox8.Text / TextBox5.Text * 100, "#.##")
@@ -878,18 +878,18 @@ Partial Public Class 查询
             ' Example: a rate of 12.5 over 25 gives 50.
             TextBox10.Text = Format(TextBox9.Text / TextBox7.Text * 100, "#.##")
         End If
-        If toicutotal = 0 Then
+        If antibiotictotal = 0 Then
             TextBox11.Text = 0
             TextBox12.Text = 0
         Else
-            TextBox11.Text = toicutotal
+            TextBox11.Text = antibiotictotal
             TextBox12.Text = Format(TextBox11.Text / TextBox5.Text * 100, "#.##")
         End If
-        If nomd = 0 Then
+        If culturetotal = 0 Then
             TextBox14.Text = 0
             TextBox15.Text = 0
         Else
-            TextBox14.Text = nomd
+            TextBox14.Text = culturetotal
             ' The denominator is TextBox11, read back from the block above, so that block must run
             ' first. The same order rule applies to grxxk0, TextBox24, TextBox26, TextBox36 and
             ' gr1 below. Each is read as a denominator after being written, and it holds "0" when
@@ -901,20 +901,20 @@ Partial Public Class 查询
         ' minus 10 such rows gives 30, shown as a rate of 75. Checked, the matching count is shown
         ' as it is.
         If CheckBox2.Checked = False Then
-            TextBox16.Text = TextBox5.Text - nw48rzkm
+            TextBox16.Text = TextBox5.Text - dvttotal
             TextBox17.Text = Format(TextBox16.Text / TextBox5.Text * 100, "#.##")
-        ElseIf nw48rzkm = 0 Then
+        ElseIf dvttotal = 0 Then
             TextBox16.Text = 0
             TextBox17.Text = 0
 
         Else
-            TextBox16.Text = nw48rzkm
+            TextBox16.Text = dvttotal
             TextBox17.Text = Format(TextBox16.Text / TextBox5.Text * 100, "#.##")
         End If
         ' grxxk0 is the denominator for all bundle, sex and age rates below, so it must be written
         ' before them. The Bundle1 and Bundle6 fields set here are written again just below from
         ' their own counts.
-        If grtotal = 0 Then
+        If shocktotal = 0 Then
             grxxk0.Text = 0
             grxxk1.Text = 0
             Bundle1.Text = 0
@@ -922,7 +922,7 @@ Partial Public Class 查询
             Bundle6.Text = 0
             Bundle16.Text = 0
         Else
-            grxxk0.Text = grtotal
+            grxxk0.Text = shocktotal
             grxxk1.Text = Format(grxxk0.Text / TextBox5.Text * 100, "#.##")
         End If
         If Bundle1a = 0 Then
@@ -1063,7 +1063,7 @@ Partial Public Class 查询
         End If
         ' TextBox26 to TextBox29 are zeroed here, but the two blocks below write them again from
         ' their own counts.
-        If ventilatortmd = 0 Then
+        If ventilatedtotal = 0 Then
             TextBox24.Text = 0
             TextBox25.Text = 0
             TextBox26.Text = 0
@@ -1071,61 +1071,61 @@ Partial Public Class 查询
             TextBox28.Text = 0
             TextBox29.Text = 0
         Else
-            TextBox24.Text = ventilatortmd
+            TextBox24.Text = ventilatedtotal
             TextBox25.Text = Format(TextBox24.Text / TextBox5.Text * 100, "#.##")
         End If
-        If rqf = 0 Then
+        If extubationtotal = 0 Then
             TextBox26.Text = 0
             TextBox27.Text = 0
         Else
-            TextBox26.Text = rqf '拔管
+            TextBox26.Text = extubationtotal '拔管
             ' The extubation rate is taken over the ventilated count in TextBox24.
             TextBox27.Text = Format(TextBox26.Text / TextBox24.Text * 100, "#.##") '拔管
         End If
-        If rqflg = 0 Then
+        If unplannedextubationtotal = 0 Then
             TextBox28.Text = 0
             TextBox29.Text = 0
 
         Else
-            TextBox28.Text = rqflg '非计划拔管
+            TextBox28.Text = unplannedextubationtotal '非计划拔管
             ' The unplanned-extubation rate is taken over the extubation count in TextBox26, not
             ' over all patients.
             TextBox29.Text = Format(TextBox28.Text / TextBox26.Text * 100, "#.##")
         End If
-        If rqf24rqrc = 0 Then
+        If reintubation48htotal = 0 Then
             TextBox30.Text = 0
             TextBox31.Text = 0
         Else
-            TextBox30.Text = rqf24rqrc '48h再插管
+            TextBox30.Text = reintubation48htotal '48h再插管
             ' The 48h reintubation rate also uses TextBox26 as its denominator.
             TextBox31.Text = Format(TextBox30.Text / TextBox26.Text * 100, "#.##") '48h再插管占比
         End If
 
 
-        If rqfzr4d = 0 Then
+        If unplannedadmissiontotal = 0 Then
             TextBox32.Text = 0
             TextBox33.Text = 0
         Else
-            TextBox32.Text = rqfzr4d '非计划入住ICU
+            TextBox32.Text = unplannedadmissiontotal '非计划入住ICU
             ' The unplanned-admission rate is taken over the full total in TextBox5.
             TextBox33.Text = Format(TextBox32.Text / TextBox5.Text * 100, "#.##") '非计划入住ICU占比
         End If
-        If rqf48chicu = 0 Then
+        If return48htotal = 0 Then
             TextBox34.Text = 0
             TextBox35.Text = 0
         Else
-            TextBox34.Text = rqf48chicu '48h重返ICU
+            TextBox34.Text = return48htotal '48h重返ICU
             ' The 48h-return rate uses a reduced denominator: the total in TextBox5, minus the
             ' rows whose outcome cell 11 is empty (TextBox36), minus deaths. Example: 40 rows, 6
             ' empty outcomes and 4 deaths give 30, so 3 returns give 10.
-            TextBox35.Text = Format(TextBox34.Text / (TextBox5.Text - TextBox36.Text - outhospmd) * 100, "#.##") '48h重返ICU
+            TextBox35.Text = Format(TextBox34.Text / (TextBox5.Text - TextBox36.Text - deathtotal) * 100, "#.##") '48h重返ICU
         End If
 
-        If rqf48rqrc = 0 Then
+        If stay30total = 0 Then
             TextBox38.Text = 0
         Else
             ' This figure is shown as a count only, with no rate.
-            TextBox38.Text = rqf48rqrc
+            TextBox38.Text = stay30total
         End If
         If pf15atotal = 0 Then
             pf15aTB.Text = 0
@@ -1184,29 +1184,29 @@ Partial Public Class 查询
             pf25cTB.Text = Format(pf25ctotal / pf25atotal, "#.##") '25分以上平均值
         End If
 
-        If grhkmd1 = 0 Then
+        If infectiontotal = 0 Then
             gr1.Text = 0
             gr11.Text = 0
         Else
-            gr1.Text = grhkmd1 '感染总
+            gr1.Text = infectiontotal '感染总
             ' The infection, healthcare-associated and resistance rates are all taken over
             ' TextBox5.
             gr11.Text = Format(gr1.Text / TextBox5.Text * 100, "#.##")
 
         End If
-        If grhkmd2 = 0 Then
+        If haitotal = 0 Then
             gr2.Text = 0
             gr12.Text = 0
         Else
-            gr2.Text = grhkmd2 'HAI
+            gr2.Text = haitotal 'HAI
             gr12.Text = Format(gr2.Text / TextBox5.Text * 100, "#.##")
 
         End If
-        If grhkmd3 = 0 Then
+        If resistancetotal = 0 Then
             gr3.Text = 0
             gr13.Text = 0
         Else
-            gr3.Text = grhkmd3 '耐药
+            gr3.Text = resistancetotal '耐药
             gr13.Text = Format(gr3.Text / TextBox5.Text * 100, "#.##")
 
         End If
