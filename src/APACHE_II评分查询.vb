@@ -1,5 +1,4 @@
 Imports System.IO
-Imports unvell.ReoGrid.DataFormat
 Imports unvell.ReoGrid.Print
 
 ''' <summary>

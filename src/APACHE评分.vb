@@ -1,4 +1,3 @@
-Imports unvell
 Imports System.IO
 Imports unvell.ReoGrid
 Imports unvell.ReoGrid.Print

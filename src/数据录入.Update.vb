@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Partial Public Class 数据录入
     Inherits System.Windows.Forms.Form
 

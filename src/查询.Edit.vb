@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Partial Public Class 查询
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports unvell.ReoGrid
-
 Partial Public Class 查询
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,3 @@
-Imports unvell.ReoGrid
-Imports unvell.ReoGrid.Formula
-Imports unvell.ReoGrid.IO
-Imports System.Data.OleDb
-
 Partial Public Class 查询
     Inherits System.Windows.Forms.Form
 

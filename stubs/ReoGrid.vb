@@ -112,10 +112,4 @@ Namespace Global.unvell.ReoGrid
         End Class
     End Namespace
 
-    Namespace DataFormat
-    End Namespace
-
-    Namespace Formula
-    End Namespace
-
 End Namespace
