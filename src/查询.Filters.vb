@@ -6,25 +6,25 @@ Partial Public Class 查询
     ''' department and column 11 the discharging department. Only departments listed in ryksDGV add
     ''' to the admission total.
     ''' </summary>
-    Private Sub sum2()
+    Private Sub 科室统计()
         Dim r2 As Integer = 0
         Dim jh2 As Integer = 0
-        Dim jsum2 As Integer = 0
+        Dim rysum As Integer = 0
         Dim rcy As Integer = 0
         Dim jz As Integer = 0
-        Dim pt As Integer = 0
+        Dim cysum As Integer = 0
         Dim ywy As Integer = 0
         Dim ywysum As Integer = 0
         '入住人数  病房人数=护理单元人数
 
         For r2 = 0 To ryksDGV.Rows.Count - 1
-            jsum2 = 0
+            rysum = 0
             For jh2 = 0 To jbxxDGV.Rows.Count - 1
                 If jbxxDGV.Rows(jh2).Cells(10).Value.ToString = ryksDGV.Rows(r2).Cells(0).Value.ToString Then
-                    jsum2 = jsum2 + 1
+                    rysum = rysum + 1
                 End If
             Next jh2
-            ryksDGV.Rows(r2).Cells(2).Value = jsum2
+            ryksDGV.Rows(r2).Cells(2).Value = rysum
 
             rcy = rcy + ryksDGV.Rows(r2).Cells(2).Value
             If ryksDGV.Rows(r2).Cells(0).Value.ToString = "急诊科" Then
@@ -36,13 +36,13 @@ Partial Public Class 查询
         RcyJzTB.Text = jz
         '出院人数
         For r2 = 0 To cyksDGV.Rows.Count - 1
-            pt = 0
+            cysum = 0
             For jh2 = 0 To jbxxDGV.Rows.Count - 1
                 If jbxxDGV.Rows(jh2).Cells(11).Value.ToString = cyksDGV.Rows(r2).Cells(0).Value.ToString Then
-                    pt = pt + 1
+                    cysum = cysum + 1
                 End If
             Next jh2
-            cyksDGV.Rows(r2).Cells(2).Value = pt
+            cyksDGV.Rows(r2).Cells(2).Value = cysum
         Next r2
 
         '预约住院通过该科

@@ -109,7 +109,7 @@ Partial Public Class 查询
     Private Sub 统计()
         pj() '平均住院天数
         sum()
-        sum2()
+        科室统计()
     End Sub
     Private Sub pj()
         Dim agetotal As Double = 0
