@@ -13,7 +13,7 @@ Public Class APACHE_II评分查询
     ''' Scratch values for printing. Each one holds the raw field and is then overwritten with its
     ''' points as text.
     ''' </summary>
-    Private nl, T, SBP, DBP, MAP, P, R, PH, HCO3, PaO2, DO2, Na, K, Cr, WBC, HCT, APS, GCSE, GCSV, GCSM As String
+    Private T, MAP, P, R, PH, HCO3, PaO2, DO2, Na, K, Cr, WBC, HCT, GCSE, GCSV, GCSM As String
 
     Private Sub APACHE_II评分查询_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DataGridView1.DataSource = LoadClass()
