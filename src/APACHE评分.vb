@@ -19,7 +19,7 @@ Public Class APACHE评分
         End If
         ' The grid must be filled before xianshi, which reads its rows to restore a saved
         ' assessment.
-        DataGridView2.DataSource = LoadClass2()
+        DataGridView2.DataSource = LoadClass()
         xianshi()
         ' The print template is read from an embedded resource into the hidden ReoGrid. Printing
         ' writes into its current worksheet.
@@ -38,14 +38,14 @@ Public Class APACHE评分
             DyButton.Enabled = False
         End If
     End Sub
-    Public Function LoadClass2() As DataTable
+    Public Function LoadClass() As DataTable
         DataGridView2.ReadOnly = True
         Return DBOperation2.DBOperate("SELECT 姓名,住院号,评估日期,年龄分,APS分,CHS分,评分,R值 FROM APACHE评分")
     End Function
     Private Sub xianshi()
         Dim i As Integer
         For i = 0 To DataGridView2.Rows.Count - 1
-            ' Cell indexes follow the column order of the SELECT in LoadClass2 (2 date, 3 age
+            ' Cell indexes follow the column order of the SELECT in LoadClass (2 date, 3 age
             ' points, 4 APS, 5 CHS, 6 total, 7 R). Every matching row is applied in turn, so the
             ' last match wins.
             If DataGridView2.Rows(i).Cells(1).Value = ZyhTB.Text Then
