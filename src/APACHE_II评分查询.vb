@@ -90,7 +90,6 @@ Public Class APACHE_II评分查询
     Private Sub 统计()
         Dim Dfcs As Double = 0, f15cs As Double = 0, f10cs As Double = 0, f1015cs As Double = 0, f1520cs As Double = 0, f2025cs As Double = 0, f25cs As Double = 0
         Dim Dfl, fl15, fl10, fl1015, fl1520, fl2025, Fl25 As Double
-        Dfl = 0 : fl15 = 0 : fl10 = 0 : fl1015 = 0 : fl1520 = 0 : fl2025 = 0 : Fl25 = 0
         Dim I As Integer = 0
         For I = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(I).Cells(8).Value >= 0 Then
@@ -140,7 +139,7 @@ Public Class APACHE_II评分查询
         Else
             Pf15aTB.Text = f15cs
             ' This divides two TextBox strings, which late binding turns into numbers. Label5 must
-            ' already hold the total set at 892, so the total has to be written before any band.
+            ' already hold the total set above, so the total has to be written before any band.
             ' Example: 40 scored rows with 8 in this band give 8 / 40 * 100 = 20, shown as "20".
             Pf15bTB.Text = Format((Pf15aTB.Text / Label5.Text) * 100, "#.##")
             Pf15cTB.Text = Format(fl15 / f15cs, "#.##")
